@@ -1,0 +1,170 @@
+Option Explicit On
+
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+
+Public Class XtraFormArchive
+
+    '変更検出用フラグ
+    Private OrderDirtyFlag As Boolean = False
+
+    ''' <summary>
+    ''' This becomes True once any entry has been returned or deleted, and it is never reset while
+    ''' the form is open.
+    ''' </summary>
+    Public ReadOnly Property Result As Boolean
+        Get
+            Return OrderDirtyFlag
+        End Get
+    End Property
+    Private Sub XtraFormArchive_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Call BookBuildingRefresh()
+    End Sub
+
+    Private Sub ToolStripMenuItemReturn_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemReturn.Click
+        If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
+
+        Dim nRow As Integer = DataGridViewBBList.SelectedRows(0).Index
+
+        Dim objControl As New ControlApp
+        ' Column 0 is hidden and identifies the entry to restore.
+        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(0).Value, "Active")
+
+        OrderDirtyFlag = True
+
+        Call BookBuildingRefresh()
+        Dim setRow As Integer
+
+        If nRow = 0 Then
+            setRow = 0
+        ElseIf nRow = DataGridViewBBList.Rows.Count - 1 Then
+            setRow = DataGridViewBBList.Rows.Count - 2
+        Else
+            setRow = nRow
+        End If
+        DataGridViewBBList.Rows(setRow).Selected = True
+
+    End Sub
+
+    Private Sub ToolStripMenuItemDelete_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDelete.Click
+        If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
+
+        'メンテナンス
+        Dim msgResult As DialogResult = XtraMessageBox.Show(CommonMassage.QuestionDeleteReary,
+                                                            My.Application.Info.ProductName,
+                                                            MessageBoxButtons.OKCancel,
+                                                            MessageBoxIcon.Warning,
+                                                            MessageBoxDefaultButton.Button2)
+
+        'ダイアログでキャンセルが選択された場合はそのまま終了
+        If msgResult = Windows.Forms.DialogResult.Cancel Then
+            Exit Sub
+        End If
+
+        Dim nRow As Integer = DataGridViewBBList.SelectedRows(0).Index
+
+        Dim objControl As New ControlApp
+        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(0).Value, "Delete")
+
+        OrderDirtyFlag = True
+
+        Call BookBuildingRefresh()
+        Dim setRow As Integer
+
+        If nRow = 0 Then
+            setRow = 0
+        ElseIf nRow = DataGridViewBBList.Rows.Count - 1 Then
+            setRow = DataGridViewBBList.Rows.Count - 2
+        Else
+            setRow = nRow
+        End If
+        DataGridViewBBList.Rows(setRow).Selected = True
+
+    End Sub
+
+    Private Sub DataGridViewBBList_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridViewBBList.CellFormatting
+        If DataGridViewBBList(1, e.RowIndex).Value.ToString = "1" Then
+            e.CellStyle.ForeColor = Color.Silver
+        Else
+            e.CellStyle.ForeColor = Color.Black
+        End If
+        ' The rank color replaces the silver or black row color for this column.
+        If e.ColumnIndex = 8 Then
+            e.CellStyle.ForeColor = GetRankForeColor(e.Value.ToString)
+            e.FormattingApplied = True
+        End If
+
+        ' The last column holds the account count N. Raw stance codes sit in hidden columns 13 to
+        ' 12+N, and the display columns run from 13+N to the one before the count. For example,
+        ' with N = 3, columns 13–15 are hidden, 16–18 are shown, 19 holds the count, and display
+        ' column 17 reads its code from column 14.
+        Dim nLeftCount As Integer = DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, e.RowIndex).Value.ToString
+        If e.ColumnIndex > 12 + nLeftCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
+            If e.ColumnIndex >= 12 + nLeftCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And Not e.Value.ToString = "" Then
+                ' The label comes from the raw code N columns to the left, together with hidden
+                ' columns 10 and 11.
+                e.Value = GetStanceName(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(10, e.RowIndex).Value, DataGridViewBBList(11, e.RowIndex).Value)
+            End If
+            ' The caution level uses hidden columns 11 and 12. Levels "1" to "3" get stronger
+            ' colors, and anything else is black. SelectionForeColor is set too, so the color
+            ' stays visible on the selected full row.
+            Select Case IsCautionStance(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(11, e.RowIndex).Value, DataGridViewBBList(12, e.RowIndex).Value)
+                Case "1"
+                    e.CellStyle.ForeColor = Color.Moccasin
+                    e.CellStyle.SelectionForeColor = Color.Moccasin
+                Case "2"
+                    e.CellStyle.ForeColor = Color.LightSalmon
+                    e.CellStyle.SelectionForeColor = Color.LightSalmon
+                Case "3"
+                    e.CellStyle.ForeColor = Color.OrangeRed
+                    e.CellStyle.SelectionForeColor = Color.OrangeRed
+                Case Else
+                    e.CellStyle.ForeColor = Color.Black
+                    e.CellStyle.SelectionForeColor = Color.Black
+            End Select
+            e.FormattingApplied = True
+        End If
+    End Sub
+
+    Private Async Sub BookBuildingRefresh()
+
+        Dim dsBookBuilding As DataSet = Await CommonModule.GetBookBuildingNetData(False, False)
+        ' The Account row count must equal the count stored in the grid's last column, or the hide
+        ' and center loops will miss the display columns.
+        Dim dtAccount As DataTable = dsBookBuilding.Tables("Account")
+
+        ' Binding a new table can rebuild the columns, so widths, alignment and visibility are set
+        ' again on every refresh.
+        DataGridViewBBList.DataSource = dsBookBuilding.Tables("BookBuilding")
+        DataGridViewBBList.Columns(0).Visible = False
+        DataGridViewBBList.Columns(1).Visible = False
+        DataGridViewBBList.Columns(2).Width = 80
+        DataGridViewBBList.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(3).Width = 50
+        DataGridViewBBList.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(4).Width = 160
+        DataGridViewBBList.Columns(5).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(6).Width = 120
+        DataGridViewBBList.Columns(6).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(7).Width = 70
+        DataGridViewBBList.Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(8).Width = 50
+        DataGridViewBBList.Columns(8).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(9).Width = 70
+        DataGridViewBBList.Columns(9).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(10).Visible = False
+        DataGridViewBBList.Columns(11).Visible = False
+        DataGridViewBBList.Columns(12).Visible = False
+        For iCol As Integer = 0 To dtAccount.Rows.Count - 1
+            ' The raw codes are hidden so the user only sees the translated copies.
+            DataGridViewBBList.Columns(13 + iCol).Visible = False
+        Next
+        For iCol As Integer = 0 To dtAccount.Rows.Count - 1
+            DataGridViewBBList.Columns(12 + dtAccount.Rows.Count + 1 + iCol).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Next
+        DataGridViewBBList.Columns(DataGridViewBBList.ColumnCount - 1).Visible = False
+
+    End Sub
+
+End Class
