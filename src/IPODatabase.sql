@@ -1,0 +1,49 @@
+-- Schema of the bundled empty data file IPODatabase.sdf at data version 1001 (no GENERAL table:
+-- ControlApp.VersionUpData upgrades it to 1300 on first start). The build runs it through sqlite3.
+CREATE TABLE ACCOUNT (
+  ACCOUNT_ID int NOT NULL PRIMARY KEY,
+  ACCOUNT_NAME nvarchar(100) COLLATE NOCASE NULL,
+  STOCKBROKER_CODE nvarchar(7) NULL,
+  VIEW_ORDER int NULL,
+  VIEW_FLAG nvarchar(1) NULL,
+  COMMENT nvarchar(300) NULL);
+CREATE TABLE STOCKBROKER (
+  STOCKBROKER_CODE nvarchar(7) NOT NULL PRIMARY KEY,
+  STOCKBROKER_NAME nvarchar(100) NULL,
+  NET_LINK_FLAG nvarchar(1) NULL,
+  COMMENT nvarchar(300) NULL);
+CREATE TABLE BOOK_BUILDING (
+  BB_ID nvarchar(20) NOT NULL PRIMARY KEY,
+  STOCK_NAME nvarchar(100) NULL,
+  MARKET_NAME nvarchar(50) NULL,
+  BUSINESS nvarchar(1000) NULL,
+  PP_DATE datetime NULL,
+  BB_FR_DATE datetime NULL,
+  BB_TO_DATE datetime NULL,
+  OP_DATE datetime NULL,
+  PE_FR_DATE datetime NULL,
+  PE_TO_DATE datetime NULL,
+  MARKET_DATE datetime NULL,
+  OFFER_NUMBER numeric(18,0) NULL,
+  SALE_NUMBER numeric(18,0) NULL,
+  OVER_ALLOTMENT_NUMBER numeric(18,0) NULL,
+  OFFER_PRICE money NULL,
+  COMMENT nvarchar(1000) NULL,
+  NET_LINK_FLAG nvarchar(1) NULL,
+  BB_REV int NULL,
+  PP_FR_PRICE money NULL,
+  PP_TO_PRICE money NULL,
+  VIEW_FLAG nvarchar(1) NULL);
+CREATE TABLE ENTRY (
+  BB_ID nvarchar(20) NOT NULL,
+  ACCOUNT_ID int NOT NULL,
+  STANCE nvarchar(2) NULL,
+  ENTRY_NUMBER numeric(18,0) NULL,
+  COMMENT nvarchar(300) NULL,
+  PRIMARY KEY (BB_ID, ACCOUNT_ID));
+CREATE TABLE ALLOT_STOCKBROKER (
+  BB_ID nvarchar(20) NOT NULL,
+  STOCKBROKER_CODE nvarchar(7) NOT NULL,
+  ALLOT_NUMBER numeric(18,0) NULL,
+  PRIMARY KEY (BB_ID, STOCKBROKER_CODE));
+INSERT INTO STOCKBROKER (STOCKBROKER_CODE, STOCKBROKER_NAME, NET_LINK_FLAG, COMMENT) VALUES ('ZZ00000', 'その他', '0', NULL);

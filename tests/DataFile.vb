@@ -1,0 +1,46 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Gives each test its own upgraded copy of the bundled data file, as the program's start does.
+''' </summary>
+Friend Module DataFile
+
+    Friend Function NewDataFile() As String
+        Dim bundled As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(CommonClass).Assembly.Location), CommonClass.DataBaseDefaultFileName)
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "welbevio-" & Guid.NewGuid().ToString("N") & ".eimd")
+        IO.File.Copy(bundled, path)
+        CommonClass.DatabaseFile = path
+        CommonClass.DatabaseFileName = IO.Path.GetFileName(path)
+        Using control As New ControlApp
+            control.VersionUpData()
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>Adds an account as XtraFormAccountEdit does and returns its id.</summary>
+    Friend Function AddAccount(name As String, stockbrokerCode As String, Optional viewFlag As String = "1") As String
+        Dim row As DataSetApp.DataTableAccountRow = New DataSetApp.DataTableAccountDataTable().NewRow()
+        row.AccountID = String.Empty
+        row.AccountName = name
+        row.StockbrokerCode = stockbrokerCode
+        row.ViewFlag = viewFlag
+        row.Comment = String.Empty
+        Using control As New ControlApp
+            Return control.SetAccount(row)
+        End Using
+    End Function
+
+    ''' <summary>A downloaded book_building.txt line as CommonModule parses it.</summary>
+    Friend Function NetRow(id As String, processing As String, name As String, rev As String, bbFrom As Date, bbTo As Date) As ArrayList
+        Return New ArrayList From {id, processing, name, "東証G", "http://example.test/" & id,
+            bbFrom.AddDays(-3), bbFrom, bbTo, bbTo.AddDays(1), bbTo.AddDays(2), bbTo.AddDays(5), bbTo.AddDays(10),
+            "100000", "20000", "15000", "1000", "1200", "1200", rev, "100", "A", "1.5", "2.0", "10", "2500"}
+    End Function
+
+    Friend Function Query(sql As String) As DataTable
+        Using control As New ControlApp
+            Return control.DataAccessObject.GetDataTable(sql)
+        End Using
+    End Function
+
+End Module

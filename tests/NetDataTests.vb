@@ -1,0 +1,55 @@
+''' <summary>
+''' Latest data and the new-version notice, through CommonModule's own download against the IPO
+''' data server stand-in, which this machine answers for www.ipo-data.example (see README).
+''' </summary>
+Public Class NetDataTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "welbevio-ipodata-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly server As Process
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(folder)
+        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(NetDataTests).Assembly.Location), "IpoDataServer.exe")
+        server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & folder & """ 80") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Kill()
+        server.WaitForExit()
+        IO.Directory.Delete(folder, True)
+    End Sub
+
+    Private Sub Serve(name As String, ParamArray lines As String())
+        IO.File.WriteAllLines(IO.Path.Combine(folder, name), lines, Text.Encoding.GetEncoding("Shift_JIS"))
+    End Sub
+
+    Private Shared Function Line(id As String, processing As String, name As String, bbFrom As Date) As String
+        Dim d As Func(Of Date, String) = Function(x) x.ToString(DATETIME_PARSE_FORMAT)
+        Return String.Join(vbTab, {id, processing, name, "東証G", "http://example.test/", d(bbFrom.AddDays(-3)), d(bbFrom), d(bbFrom.AddDays(3)),
+                                   d(bbFrom.AddDays(4)), d(bbFrom.AddDays(5)), d(bbFrom.AddDays(8)), d(bbFrom.AddDays(12)),
+                                   "100000", "20000", "15000", "1000", "1200", "", "1", "100", "S", "1.5", "2.0", "", ""})
+    End Function
+
+    <Fact>
+    Public Async Function LatestDataIsDownloadedImportedAndListed() As Task
+        NewDataFile()
+        AddAccount("口座A", "KK00052")
+        Serve("book_building.txt", Line("2001", "", "ダウンロード銘柄", Today), Line("2002", "N", "停止銘柄", Today.AddDays(1)))
+        Serve("allot_stockbroker.txt", "2001" & vbTab & "KK00052" & vbTab & "500", "2002" & vbTab & "ZZ00000" & vbTab & "10")
+        Dim list As DataTable = (Await GetBookBuildingNetData(True, True)).Tables("BookBuilding")
+        Assert.Equal(2, list.Rows.Count)
+        Assert.Equal("ダウンロード銘柄", list.Rows(0)(COL_STOCK_NAME))
+        Assert.Equal("0", list.Rows(0)(13))
+        Assert.Equal("1", list.Rows(1)(COL_STOP_FLAG))
+        Assert.Equal("99", list.Rows(1)(13))
+    End Function
+
+    <Fact>
+    Public Async Function LatestVersionIsTheFirstFieldOfTheNoticeFile() As Task
+        Serve("ipomanager.txt", "9.8.7" & vbTab & "新しい版があります")
+        Assert.Equal("9.8.7", Await GetInfoNetData())
+    End Function
+
+End Class
