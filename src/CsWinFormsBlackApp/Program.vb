@@ -13,10 +13,10 @@ Friend NotInheritable Class Program
         DevExpress.Skins.SkinManager.EnableFormSkins()
         DevExpress.LookAndFeel.UserLookAndFeel.[Default].SetSkinStyle("DevExpress Dark Style")
         Dim myCommon As New CommonClass
-        Dim mut As System.Threading.Mutex
+        Dim mut As ProcessMutex
         ' The mutex is named after CommonClass.ApricationName, so a second process using the same
         ' name finds it already held.
-        mut = New System.Threading.Mutex(False, CommonClass.ApricationName)
+        mut = New ProcessMutex(False, CommonClass.ApricationName)
 
         '２重起動のチェック
         If mut.WaitOne(0, False) = False Then
