@@ -52,4 +52,38 @@ Public Class NetDataTests
         Assert.Equal("9.8.7", Await GetInfoNetData())
     End Function
 
+    <Fact>
+    Public Sub MainWindowShowsTheListColouredAndTheNewVersionNotice()
+        NewDataFile()
+        AddAccount("口座A", "KK00052")
+        Serve("book_building.txt", Line("2001", "", "本日締切", Today.AddDays(-3)), Line("2002", "N", "停止銘柄", Today.AddDays(1)))
+        Serve("allot_stockbroker.txt", "2001" & vbTab & "KK00052" & vbTab & "500")
+        Serve("ipomanager.txt", "99.0.0")
+        Global.WelbeVio.My.MySettings.Default.AutoNetDataGet = NETDATA_AUTO
+        Using main As New XtraFormMain
+            main.Show()
+            Dim grid As DataGridView = main.DataGridViewBBList
+            Dim giveUp As Date = Now.AddSeconds(30)
+            Do While (grid.RowCount < 2 OrElse Not main.ToolStripMenuItemInfo.Available) AndAlso Now < giveUp
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.True(main.ToolStripMenuItemInfo.Available)
+            Assert.Equal("本日締切", main.HyperLinkEditStockName.Text)
+            Assert.Equal(1, main.FlowLayoutPanelEntry.Controls.Count)
+
+            ' The account's name column (14) shows the stance name, red on the last BB day; a
+            ' stopped offering's row is grey.
+            Dim format As Reflection.MethodInfo = GetType(XtraFormMain).GetMethod("DataGridViewBBList_CellFormatting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim stance As New DataGridViewCellFormattingEventArgs(14, 0, grid(14, 0).Value, GetType(String), New DataGridViewCellStyle)
+            format.Invoke(main, {grid, stance})
+            Assert.Equal("BB期間中", stance.Value)
+            Assert.Equal(Color.OrangeRed, stance.CellStyle.ForeColor)
+            Dim stopped As New DataGridViewCellFormattingEventArgs(COL_STOCK_NAME, 1, grid(COL_STOCK_NAME, 1).Value, GetType(String), New DataGridViewCellStyle)
+            format.Invoke(main, {grid, stopped})
+            Assert.Equal(Color.Silver, stopped.CellStyle.ForeColor)
+            main.Close()
+        End Using
+    End Sub
+
 End Class
