@@ -62,6 +62,11 @@ Namespace DevExpress.XtraEditors
                 AutoSize = (value <> LabelAutoSizeMode.None)
             End Set
         End Property
+
+        ' A fixed-size label is never shorter than a line of its font: a shorter one draws no text.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, width, If(AutoSize, height, Math.Max(height, JapaneseLineHeight(Font))), specified)
+        End Sub
     End Class
 
     Public Class SimpleButton
@@ -315,6 +320,12 @@ Namespace DevExpress.XtraEditors
             SkinColors.Apply(Me, SkinColors.EditBack)
         End Sub
 
+        ' Mono sizes drop-down rows for Latin text, and a row too low for its Japanese text is left blank.
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            ItemHeight = JapaneseLineHeight(Font)
+        End Sub
+
         Public ReadOnly Property Properties As RepositoryItemComboBox
 
         Public Shadows Property SelectedIndex As Integer
@@ -335,6 +346,12 @@ Namespace DevExpress.XtraEditors
             DropDownStyle = ComboBoxStyle.DropDownList
             Properties = New RepositoryItemLookUpEdit(Me)
             SkinColors.Apply(Me, SkinColors.EditBack)
+        End Sub
+
+        ' Mono sizes drop-down rows for Latin text, and a row too low for its Japanese text is left blank.
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            ItemHeight = JapaneseLineHeight(Font)
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemLookUpEdit
@@ -366,6 +383,17 @@ Namespace DevExpress.XtraEditors
                 Checked = CBool(value)
             End Set
         End Property
+
+        ' Never shorter than a line of its font, as the editor's own height follows the font:
+        ' a shorter box draws no caption at all.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, width, Math.Max(height, JapaneseLineHeight(Font)), specified)
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            Height = Height
+        End Sub
     End Class
 
     ' One radio button per item, stacked top to bottom; EditValue is the checked item's value.
@@ -424,6 +452,22 @@ Namespace DevExpress.XtraEditors
             Get
                 Return Items.Count
             End Get
+        End Property
+
+        ' Rows as high as a line of Japanese text, which Mono's Latin measure would clip.
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            ItemHeight = JapaneseLineHeight(Font)
+        End Sub
+
+        ' An index outside the list (0 in an empty list) selects nothing instead of throwing.
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                MyBase.SelectedIndex = If(value >= -1 AndAlso value < Items.Count, value, -1)
+            End Set
         End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -500,5 +544,12 @@ Namespace DevExpress.XtraEditors
             End Try
         End Sub
     End Class
+
+    Friend Module TextHeights
+        ' The height of a line of Japanese text in the font (taller than Mono's Latin measure).
+        Public Function JapaneseLineHeight(font As Font) As Integer
+            Return TextRenderer.MeasureText("あ", font).Height
+        End Function
+    End Module
 
 End Namespace
