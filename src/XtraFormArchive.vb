@@ -33,7 +33,6 @@ Public Class XtraFormArchive
 
         OrderDirtyFlag = True
 
-        Call BookBuildingRefresh()
         Dim setRow As Integer
 
         If nRow = 0 Then
@@ -44,6 +43,7 @@ Public Class XtraFormArchive
             setRow = nRow
         End If
         DataGridViewBBList.Rows(setRow).Selected = True
+        Call BookBuildingRefresh()
 
     End Sub
 
@@ -69,7 +69,6 @@ Public Class XtraFormArchive
 
         OrderDirtyFlag = True
 
-        Call BookBuildingRefresh()
         Dim setRow As Integer
 
         If nRow = 0 Then
@@ -80,6 +79,7 @@ Public Class XtraFormArchive
             setRow = nRow
         End If
         DataGridViewBBList.Rows(setRow).Selected = True
+        Call BookBuildingRefresh()
 
     End Sub
 

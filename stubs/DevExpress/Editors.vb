@@ -273,6 +273,10 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Properties = New RepositoryItemDateEdit(Me)
             EditValue = Nothing
+            ' Mono's drop-down calendar raises no CloseUp, and no ValueChanged for the date already
+            ' held; its DateSelected comes with every pick, today's included.
+            Dim calendar As MonthCalendar = GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Me)
+            If calendar IsNot Nothing Then AddHandler calendar.DateSelected, Sub() EditValue = Value
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemDateEdit
@@ -298,15 +302,10 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        ' Picking a date, even the one already shown, fills an empty editor.
+        ' Choosing another date fills an empty editor; closing the calendar without a pick leaves it empty.
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             If empty Then EditValue = Value
             MyBase.OnValueChanged(e)
-        End Sub
-
-        Protected Overrides Sub OnCloseUp(e As EventArgs)
-            If empty Then EditValue = Value
-            MyBase.OnCloseUp(e)
         End Sub
     End Class
 
