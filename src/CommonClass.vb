@@ -73,7 +73,7 @@ Public Class CommonClass
             Dim path As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\" & DataBaseDefaultPath & "\" & UserDataBaseFileName
             Try
                 ' コピー
-                My.Computer.FileSystem.CopyFile(file, path, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.CopyFile(file, path, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
             Catch ex As Exception
                 MessageBox.Show(String.Format(CommonMassage.UpdateError, ex.Message, ex.StackTrace),
                                                 My.Application.Info.ProductName, MessageBoxButtons.OK)

@@ -368,10 +368,10 @@ Module CommonModule
                                                                ' With no proxy, the request goes straight to the
                                                                ' host even when a system proxy is configured.
                                                                wc.Proxy = Nothing
+                                                               Dim bs As System.IO.Stream = Nothing
+                                                               Dim sr As System.IO.StreamReader = Nothing
                                                                Try
                                                                    'URL等の情報を設定する
-                                                                   Dim bs As System.IO.Stream
-                                                                   Dim sr As System.IO.StreamReader
                                                                    ' Both downloaded files are decoded as Shift_JIS. A
                                                                    ' file in another encoding would garble the text
                                                                    ' fields without raising an error.
@@ -471,6 +471,11 @@ Module CommonModule
                                                                                                               MessageBoxIcon.Error,
                                                                                                               MessageBoxDefaultButton.Button1)
 
+                                                               Finally
+                                                                   ' A download that failed part way is closed here too.
+                                                                   If sr IsNot Nothing Then sr.Close()
+                                                                   If bs IsNot Nothing Then bs.Close()
+                                                                   wc.Dispose()
                                                                End Try
 
                                                            End If
@@ -512,10 +517,10 @@ Module CommonModule
                                                    Dim wc As New System.Net.WebClient()
 
                                                    wc.Proxy = Nothing
+                                                   Dim bs As System.IO.Stream = Nothing
+                                                   Dim sr As System.IO.StreamReader = Nothing
                                                    Try
                                                        'URL等の情報を設定する
-                                                       Dim bs As System.IO.Stream
-                                                       Dim sr As System.IO.StreamReader
                                                        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding(ENCODE)
 
                                                        bs = wc.OpenRead(NEW_INFO_URL)
@@ -538,6 +543,10 @@ Module CommonModule
                                                                                                   MessageBoxIcon.Error,
                                                                                                   MessageBoxDefaultButton.Button1)
 
+                                                   Finally
+                                                       If sr IsNot Nothing Then sr.Close()
+                                                       If bs IsNot Nothing Then bs.Close()
+                                                       wc.Dispose()
                                                    End Try
 
                                                    Return RetInfo

@@ -147,9 +147,9 @@ Public Class ControlApp
                 bookBuildingComputedRow(9) = DecimalFormatParse(bookBuildingRow.OpeningPrice, "#,0")
 
                 'DateTimeオブジェクトで設定
-                bookBuildingComputedRow(10) = CDate(bookBuildingRow.BBRFDate)
-                bookBuildingComputedRow(11) = CDate(bookBuildingRow.BBTODate)
-                bookBuildingComputedRow(12) = CDate(bookBuildingRow.PETODate)
+                bookBuildingComputedRow(10) = If(IsDate(bookBuildingRow.BBRFDate), CDate(bookBuildingRow.BBRFDate), Nothing)
+                bookBuildingComputedRow(11) = If(IsDate(bookBuildingRow.BBTODate), CDate(bookBuildingRow.BBTODate), Nothing)
+                bookBuildingComputedRow(12) = If(IsDate(bookBuildingRow.PETODate), CDate(bookBuildingRow.PETODate), Nothing)
 
                 'EntryAccountに存在しない口座はempty
                 Dim entryAccountList As DataSetApp.EntryAccountDataTable = modelApp.SelectEntryAccountList(bookBuildingRow.BBID)
@@ -884,8 +884,9 @@ Public Class ControlApp
         Try
             BeginTransaction()
 
-            ' Only the book-building row is deleted here.
+            ' The offering and its broker allotments are deleted together.
             modelCommon.DeleteBookBuilding(_BBID)
+            modelCommon.DeleteAllotStockbroker(_BBID)
 
             result = True
 

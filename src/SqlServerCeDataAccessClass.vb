@@ -39,10 +39,11 @@ Public Class SqlServerCeDataAccessClass
         Else
             str2 = "Data Source = " + DataBaseFileName + ";Password = " + NewPassword
         End If
-        Dim sc As SqlCeEngine = New SqlCeEngine(str1)
-        ' Compacting into the second connection string rewrites the file with the new password, or
-        ' with none when it is empty.
-        sc.Compact(str2)
+        Using sc As SqlCeEngine = New SqlCeEngine(str1)
+            ' Compacting into the second connection string rewrites the file with the new password,
+            ' or with none when it is empty.
+            sc.Compact(str2)
+        End Using
     End Sub
     ''' <summary>
     ''' パスワードの確認
@@ -107,17 +108,22 @@ Public Class SqlServerCeDataAccessClass
         Transaction = Connection.BeginTransaction()
     End Sub
     Public Sub CommitTransaction()
-        ' Without BeginTransaction, commit and rollback do nothing.
+        ' Without a current transaction, commit and rollback do nothing. A finished transaction is
+        ' released, so later commands run without it.
         If (Transaction Is Nothing) Then
             Exit Sub
         End If
         Transaction.Commit()
+        Transaction.Dispose()
+        Transaction = Nothing
     End Sub
     Public Sub RollBackTransaction()
         If (Transaction Is Nothing) Then
             Exit Sub
         End If
         Transaction.Rollback()
+        Transaction.Dispose()
+        Transaction = Nothing
     End Sub
     ''' <summary>
     ''' sql文を実行する。
@@ -211,6 +217,12 @@ Public Class SqlServerCeDataAccessClass
     Protected Overridable Sub Dispose(disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
+                ' An open transaction is rolled back with its connection.
+                If (Transaction IsNot Nothing) Then
+                    Transaction.Dispose()
+                    Transaction = Nothing
+                End If
+                CloseConnection()
             End If
         End If
         Me.disposedValue = True

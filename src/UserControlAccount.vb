@@ -187,7 +187,7 @@ Public Class UserControlAccount
                 ElseIf _BBTodate < Today Then
                     Return 2
                 Else
-                    Return String.Empty
+                    Return -1
                 End If
             ' Indexes 3 to 13 follow the key order in ImageListStance (stance10.png to
             ' stance90.png). Reordering that list breaks this mapping.
@@ -217,7 +217,7 @@ Public Class UserControlAccount
                 ' -1 selects no image, and ImageListStance holds no stance99 key.
                 Return -1
             Case Else
-                Return String.Empty
+                Return -1
         End Select
 
     End Function

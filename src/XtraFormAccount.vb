@@ -110,6 +110,7 @@ Public Class XtraFormAccount
 
         ' On cancel nothing is saved and Result stays as it was.
         If frm.Result = False Then
+            frm.Dispose()
             Exit Sub
         End If
 
@@ -129,6 +130,7 @@ Public Class XtraFormAccount
 
         Dim cA As New ControlApp()
         cA.SetAccount(DR)
+        cA.Dispose()
         OrderDirtyFlag = True
 
         ' A new account is selected at the bottom of the list.
@@ -163,6 +165,7 @@ Public Class XtraFormAccount
         frm.ShowDialog()
 
         If frm.Result = False Then
+            frm.Dispose()
             Exit Sub
         End If
 
@@ -182,6 +185,7 @@ Public Class XtraFormAccount
 
         Dim cA As New ControlApp()
         cA.SetAccount(DR2)
+        cA.Dispose()
         OrderDirtyFlag = True
 
         Call AccountListRefresh("selected")
@@ -212,7 +216,7 @@ Public Class XtraFormAccount
         OrderDirtyFlag = True
         Call AccountListRefresh("selected")
 
-        My.Forms.XtraFormAccountEdit.Dispose()
+        cA.Dispose()
 
     End Sub
 
@@ -243,6 +247,7 @@ Public Class XtraFormAccount
         ' The swap is saved to the store first. The reload then reads the new order, and
         ' "selected-1" moves the selection along with the item.
         cA.SetAccountViewOrderSwap(DR1.AccountID, DR2.AccountID)
+        cA.Dispose()
         OrderDirtyFlag = True
         Call AccountListRefresh("selected-1")
 
@@ -272,6 +277,7 @@ Public Class XtraFormAccount
         Dim cA As New ControlApp
         ' Same as moving up. "selected+1" keeps the moved item selected after the reload.
         cA.SetAccountViewOrderSwap(DR1.AccountID, DR2.AccountID)
+        cA.Dispose()
         OrderDirtyFlag = True
         Call AccountListRefresh("selected+1")
 

@@ -66,6 +66,9 @@ Public Class XtraFormAccountEdit
             ds = da.GetStockbrokerList
         Catch ex As Exception
             MessageBox.Show(String.Format(CommonMassage.UpdateError, ex.Message, ex.StackTrace), My.Application.Info.ProductName, MessageBoxButtons.OK)
+            ' Without the broker list the form cannot be filled, so it closes with Result False.
+            Me.Close()
+            Exit Sub
         Finally
             da.Dispose()
             da = Nothing

@@ -22,7 +22,7 @@ Public Class XtraFormArchive
         Call BookBuildingRefresh()
     End Sub
 
-    Private Sub ToolStripMenuItemReturn_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemReturn.Click
+    Private Async Sub ToolStripMenuItemReturn_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemReturn.Click
         If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
 
         Dim nRow As Integer = DataGridViewBBList.SelectedRows(0).Index
@@ -42,12 +42,14 @@ Public Class XtraFormArchive
         Else
             setRow = nRow
         End If
-        DataGridViewBBList.Rows(setRow).Selected = True
-        Call BookBuildingRefresh()
+        ' The row is chosen from the old list and selected once the new list is bound; an emptied
+        ' list selects nothing.
+        Await BookBuildingRefresh()
+        If setRow < DataGridViewBBList.Rows.Count Then DataGridViewBBList.Rows(setRow).Selected = True
 
     End Sub
 
-    Private Sub ToolStripMenuItemDelete_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDelete.Click
+    Private Async Sub ToolStripMenuItemDelete_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDelete.Click
         If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
 
         'メンテナンス
@@ -78,8 +80,10 @@ Public Class XtraFormArchive
         Else
             setRow = nRow
         End If
-        DataGridViewBBList.Rows(setRow).Selected = True
-        Call BookBuildingRefresh()
+        ' The row is chosen from the old list and selected once the new list is bound; an emptied
+        ' list selects nothing.
+        Await BookBuildingRefresh()
+        If setRow < DataGridViewBBList.Rows.Count Then DataGridViewBBList.Rows(setRow).Selected = True
 
     End Sub
 
@@ -127,7 +131,7 @@ Public Class XtraFormArchive
         End If
     End Sub
 
-    Private Async Sub BookBuildingRefresh()
+    Private Async Function BookBuildingRefresh() As Task
 
         Dim dsBookBuilding As DataSet = Await CommonModule.GetBookBuildingNetData(False, False)
         ' The Account row count must equal the count stored in the grid's last column, or the hide
@@ -165,6 +169,6 @@ Public Class XtraFormArchive
         Next
         DataGridViewBBList.Columns(DataGridViewBBList.ColumnCount - 1).Visible = False
 
-    End Sub
+    End Function
 
 End Class

@@ -36,6 +36,9 @@ Public Class XtraFormBB
 
         Catch ex As Exception
             MessageBox.Show(String.Format(CommonMassage.UpdateError, ex.Message, ex.StackTrace), My.Application.Info.ProductName, MessageBoxButtons.OK)
+            ' Without the data the form cannot be filled, so it closes with Result False.
+            Me.Close()
+            Exit Sub
         Finally
             ' Disposed whether or not the load failed.
             control.Dispose()

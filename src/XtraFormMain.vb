@@ -11,14 +11,14 @@ Imports DevExpress.XtraEditors.Controls
 Public Class XtraFormMain
 
     '最新情報
-    Private Sub ToolStripMenuItemRefresh_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemRefresh.Click
+    Private Async Sub ToolStripMenuItemRefresh_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemRefresh.Click
 
         ' Moving focus off the comment box raises its Validated event, so a pending comment is
         ' saved before the list is rebuilt.
         Me.DataGridViewBBList.Focus()
 
         '全件更新
-        BookBuildingRefresh(True, True, True)
+        Await BookBuildingRefresh(True, True, True)
 
     End Sub
 
@@ -155,11 +155,11 @@ Public Class XtraFormMain
 
 
     '選択しデータの切り替え
-    Private Sub DataGridViewBBList_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridViewBBList.RowEnter
+    Private Sub DataGridViewBBList_RowEnter(sender As Object, e As EventArgs) Handles DataGridViewBBList.SelectionChanged
 
-        ' This handler reads SelectedRows instead of its arguments, so it can be called with
-        ' Nothing after sorting or reloading. With no selection, every detail field is cleared and
-        ' reset to white.
+        ' This handler runs once the selection has changed and reads SelectedRows instead of its
+        ' arguments, so it can be called with Nothing after sorting or reloading. With no
+        ' selection, every detail field is cleared and reset to white.
         If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then
             '初期化
             HyperLinkEditStockName.Text = String.Empty
@@ -186,7 +186,14 @@ Public Class XtraFormMain
             LabelControlOANumber.Text = String.Empty
             LabelControlPPPrice.Text = String.Empty
             LabelControlOfferPrice.Text = String.Empty
+            LabelControlOpeningPrice.Text = String.Empty
+            LabelControlFcPriceRate.Text = String.Empty
+            LabelControlFcBreakingRate.Text = String.Empty
             TextEditBBComment.Text = String.Empty
+            For Each oldUser As UserControlAccount In FlowLayoutPanelEntry.Controls.OfType(Of UserControlAccount)().ToArray()
+                RemoveHandler oldUser.EntryChange, AddressOf EntryChange
+                oldUser.Dispose()
+            Next
             FlowLayoutPanelEntry.Controls.Clear()
             Exit Sub
         End If
@@ -288,7 +295,11 @@ Public Class XtraFormMain
         TextEditBBComment.Text = rowBB.Comment
 
         ' The panels are rebuilt for each selection. Each panel's Tag holds its account's position
-        ' i, which EntryChange uses to find its grid columns.
+        ' i, which EntryChange uses to find its grid columns. The old panels are released first.
+        For Each oldUser As UserControlAccount In FlowLayoutPanelEntry.Controls.OfType(Of UserControlAccount)().ToArray()
+            RemoveHandler oldUser.EntryChange, AddressOf EntryChange
+            oldUser.Dispose()
+        Next
         FlowLayoutPanelEntry.Controls.Clear()
         For i As Integer = 0 To dtAccount.Rows.Count - 1
             Dim rowAccount As DataSetApp.EntryAccountRow = dtAccount.Rows(i)
@@ -308,10 +319,10 @@ Public Class XtraFormMain
             user.Stance = rowAccount.Stance
             user.EntryNumber = rowAccount.EntryNumber
             user.Comment = rowAccount.Comment
-            user.BBFromDate = rowBB.BBRFDate
-            user.BBToDate = rowBB.BBTODate
-            user.PEFromDate = rowBB.PEFRDate
-            user.PEToDate = rowBB.PETODate
+            user.BBFromDate = If(IsDate(rowBB.BBRFDate), CDate(rowBB.BBRFDate), Nothing)
+            user.BBToDate = If(IsDate(rowBB.BBTODate), CDate(rowBB.BBTODate), Nothing)
+            user.PEFromDate = If(IsDate(rowBB.PEFRDate), CDate(rowBB.PEFRDate), Nothing)
+            user.PEToDate = If(IsDate(rowBB.PETODate), CDate(rowBB.PETODate), Nothing)
             user.Tag = i
             FlowLayoutPanelEntry.Controls.Add(user)
 
@@ -404,7 +415,7 @@ Public Class XtraFormMain
     End Sub
 
     'フォームの開始処理
-    Private Sub XtraFormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub XtraFormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'フォームサイズを復元
         If My.Settings.WindowState <> FormWindowState.Minimized And My.Settings.Width > 0 And My.Settings.Heigth > 0 Then
@@ -437,11 +448,11 @@ Public Class XtraFormMain
         '初期化
         If My.Settings.AutoNetDataGet = "0" Then
             '全件更新
-            BookBuildingRefresh(True, True, True)
+            Await BookBuildingRefresh(True, True, True)
         Else
             ' A setting of "0" fetches network data on start. Any other value loads only local
             ' data.
-            BookBuildingRefresh(False, True, True)
+            Await BookBuildingRefresh(False, True, True)
         End If
 
         '名称設定
@@ -499,7 +510,7 @@ Public Class XtraFormMain
     End Sub
 
     'データファイルを開く
-    Private Sub ToolStripMenuItemFileOpen_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemFileOpen.Click
+    Private Async Sub ToolStripMenuItemFileOpen_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemFileOpen.Click
 
         Me.DataGridViewBBList.Focus()
 
@@ -534,9 +545,9 @@ Public Class XtraFormMain
             cApp.VersionUpData()
 
             '全件更新
-            BookBuildingRefresh(False, True, True)
-            ' The path is remembered for later sessions only after the new file upgraded without
-            ' an exception.
+            Await BookBuildingRefresh(False, True, True)
+            ' The path is remembered for later sessions only after the new file upgraded and
+            ' loaded without an exception.
             My.Settings.DataFile = CommonClass.DatabaseFile
             My.Settings.Save()
         Catch ex As Exception
@@ -565,7 +576,7 @@ Public Class XtraFormMain
     End Sub
 
     '名前を付けて保存
-    Private Sub ToolStripMenuItemAsFile_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemAsFile.Click
+    Private Async Sub ToolStripMenuItemAsFile_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemAsFile.Click
 
         ' Leaving the comment box first saves any pending comment before the file is copied.
         Me.DataGridViewBBList.Focus()
@@ -615,7 +626,7 @@ Public Class XtraFormMain
 
         Try
             '全件更新
-            BookBuildingRefresh(False, True, True)
+            Await BookBuildingRefresh(False, True, True)
             My.Settings.DataFile = CommonClass.DatabaseFile
             My.Settings.Save()
         Catch ex As Exception
@@ -780,11 +791,11 @@ Public Class XtraFormMain
         Dim fvi As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         ' An empty result keeps the notice hidden. The notice is shown only when the fetched
-        ' version string compares greater than this build's major.minor.build.
+        ' version is greater than this build's major.minor.build, compared part by part.
         If String.Empty.Equals(xVersion) Then
             ToolStripMenuItemInfo.Visible = False
         Else
-            If xVersion > fvi.ProductMajorPart.ToString + "." + fvi.ProductMinorPart.ToString + "." + fvi.ProductBuildPart.ToString Then
+            If New Version(xVersion) > New Version(fvi.ProductMajorPart, fvi.ProductMinorPart, fvi.ProductBuildPart) Then
                 ToolStripMenuItemInfo.Visible = True
             End If
         End If

@@ -57,6 +57,7 @@ Public Class XtraFormStockbrokerEdit
     Try
       Try
         appControl.SetDefaultLotteryAllocation(ListBoxControlStockbrokerList.SelectedValue)
+        _ResultStatus = True
       Catch ex As Exception
         MessageBox.Show(String.Format(CommonMassage.UpdateError, ex.Message, ex.StackTrace),
                 My.Application.Info.ProductName, MessageBoxButtons.OK)
@@ -64,7 +65,6 @@ Public Class XtraFormStockbrokerEdit
     Finally
       appControl.Dispose()
     End Try
-    _ResultStatus = True
     StockbrokerListRefrash(LastSelectedIndex)
 
   End Sub
@@ -106,6 +106,7 @@ Public Class XtraFormStockbrokerEdit
           ' The rate is stored as a fraction, so the percent is divided by 100: an entry of 25 is
           ' saved as 0.25.
           appControl.SetLotteryAllocation(ListBoxControlStockbrokerList.SelectedValue, value / 100)
+          _ResultStatus = True
 
         Catch ex As Exception
           MessageBox.Show(String.Format(CommonMassage.UpdateError, ex.Message, ex.StackTrace),
@@ -115,7 +116,6 @@ Public Class XtraFormStockbrokerEdit
       Finally
         appControl.Dispose()
       End Try
-      _ResultStatus = True
       StockbrokerListRefrash(LastSelectedIndex)
     End If
   End Sub

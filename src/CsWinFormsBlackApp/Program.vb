@@ -28,8 +28,9 @@ Friend NotInheritable Class Program
 
             mt.VersionUpData()
 
-            Application.Run(New XtraFormMain())
-            XtraFormMain.Dispose()
+            Dim mainForm As New XtraFormMain()
+            Application.Run(mainForm)
+            mainForm.Dispose()
 
             '多重起動禁止解除
             mut.ReleaseMutex()

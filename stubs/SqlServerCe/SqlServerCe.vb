@@ -48,12 +48,17 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeTransaction
+        Implements IDisposable
         Friend Inner As SqliteTransaction
         Public Sub Commit()
             Inner.Commit()
         End Sub
         Public Sub Rollback()
             Inner.Rollback()
+        End Sub
+        ' A transaction still open is rolled back.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Inner.Dispose()
         End Sub
     End Class
 
@@ -166,6 +171,7 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeEngine
+        Implements IDisposable
         Private ReadOnly Source As String
         Public Sub New(connectionString As String)
             Source = SqlCeConnection.FilePath(connectionString)
@@ -186,6 +192,9 @@ Namespace System.Data.SqlServerCe
             End Using
             Global.System.IO.File.Copy(temp, If(String.IsNullOrEmpty(target), Source, target), True)
             Global.System.IO.File.Delete(temp)
+        End Sub
+        ' The engine holds nothing open between calls.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace
