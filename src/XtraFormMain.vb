@@ -11,14 +11,14 @@ Imports DevExpress.XtraEditors.Controls
 Public Class XtraFormMain
 
     '最新情報
-    Private Async Sub ToolStripMenuItemRefresh_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemRefresh.Click
+    Private Sub ToolStripMenuItemRefresh_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemRefresh.Click
 
         ' Moving focus off the comment box raises its Validated event, so a pending comment is
         ' saved before the list is rebuilt.
         Me.DataGridViewBBList.Focus()
 
         '全件更新
-        Await BookBuildingRefresh(True, True, True)
+        BookBuildingRefresh(True, True, True)
 
     End Sub
 
@@ -415,7 +415,7 @@ Public Class XtraFormMain
     End Sub
 
     'フォームの開始処理
-    Private Async Sub XtraFormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraFormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'フォームサイズを復元
         If My.Settings.WindowState <> FormWindowState.Minimized And My.Settings.Width > 0 And My.Settings.Heigth > 0 Then
@@ -448,11 +448,11 @@ Public Class XtraFormMain
         '初期化
         If My.Settings.AutoNetDataGet = "0" Then
             '全件更新
-            Await BookBuildingRefresh(True, True, True)
+            BookBuildingRefresh(True, True, True)
         Else
             ' A setting of "0" fetches network data on start. Any other value loads only local
             ' data.
-            Await BookBuildingRefresh(False, True, True)
+            BookBuildingRefresh(False, True, True)
         End If
 
         '名称設定
