@@ -53,6 +53,12 @@ Public Class ControlAppTests
         Assert.Equal("99", row(13))
         Assert.Equal("0", row(14))
         Assert.Equal("2", row(17))
+
+        ' An offering stored without its BB and purchase dates still lists, with an empty period.
+        Query("UPDATE BOOK_BUILDING SET BB_FR_DATE = NULL, BB_TO_DATE = NULL, PE_TO_DATE = NULL")
+        Using control As New ControlApp
+            Assert.Equal(String.Empty, control.GetBookBuildingList(True).Tables("BookBuilding").Rows(0)(COL_FR_DATE))
+        End Using
     End Sub
 
     <Fact>
@@ -140,7 +146,8 @@ Public Class ControlAppTests
     Public Sub ArchiveReturnAndDeleteMoveTheOfferingBetweenTheLists()
         NewDataFile()
         Using control As New ControlApp
-            control.SetBookBuilding(New ArrayList From {NetRow("1001", "", "銘柄X", "1", Today, Today.AddDays(3))}, New ArrayList)
+            control.SetBookBuilding(New ArrayList From {NetRow("1001", "", "銘柄X", "1", Today, Today.AddDays(3))},
+                                    New ArrayList From {New ArrayList From {"1001", "KK00052", "300"}})
             control.SetBookBuildingArchive("1001", "Archive")
             Assert.Equal(0, control.GetBookBuildingList(True).Tables("BookBuilding").Rows.Count)
             Assert.Equal(1, control.GetBookBuildingList(False).Tables("BookBuilding").Rows.Count)
@@ -150,7 +157,28 @@ Public Class ControlAppTests
             control.SetBookBuildingArchive("1001", "Delete")
             Assert.Equal(0, control.GetBookBuildingList(True).Tables("BookBuilding").Rows.Count)
             Assert.Equal(0, control.GetBookBuildingList(False).Tables("BookBuilding").Rows.Count)
+            control.DelBookBuilding("1001")
         End Using
+        Assert.Equal(0, Query("SELECT * FROM ALLOT_STOCKBROKER").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FinishedAndDisposedTransactionsAreReleased()
+        Dim path As String = NewDataFile()
+        ' A committed transaction is not committed or rolled back a second time.
+        Using control As New ControlApp
+            control.SetBookBuildingComment("1001", "メモ")
+            control.CommitTransaction()
+            control.RollBackTransaction()
+        End Using
+        ' Disposing rolls back an open transaction and frees the file for the next writer.
+        Dim dao As New SqlServerCeDataAccessClass
+        dao.OpenConnection(path, String.Empty)
+        dao.BeginTransaction()
+        dao.ExecuteSql("DELETE FROM STOCKBROKER")
+        dao.Dispose()
+        AddAccount("口座A", "KK00052")
+        Assert.Equal(1, Query("SELECT * FROM STOCKBROKER WHERE STOCKBROKER_CODE = 'KK00052'").Rows.Count)
     End Sub
 
     <Fact>

@@ -19,6 +19,9 @@ Public Class UserControlAccountTests
             Assert.Equal({0, 10, 99, 10}, changes.ToArray())
             Assert.Equal("申込済", panel.SimpleButtonStance.Text)
             Assert.Equal(3, panel.SimpleButtonStance.ImageIndex)
+            ' A stance with no image shows none.
+            panel.Stance = 5
+            Assert.Equal(-1, panel.SimpleButtonStance.ImageIndex)
         End Using
     End Sub
 
