@@ -14,6 +14,8 @@ Public Class FormTests
         End Using
         Query("UPDATE BOOK_BUILDING SET BB_FR_DATE = NULL, BB_TO_DATE = NULL, PE_FR_DATE = NULL, PE_TO_DATE = NULL WHERE BB_ID = '1002'")
         Global.WelbeVio.My.MySettings.Default.AutoNetDataGet = NETDATA_MANUAL
+        ' The list's refresh goes on after its Await on a pool thread, whichever thread runs this test.
+        Threading.SynchronizationContext.SetSynchronizationContext(New Threading.SynchronizationContext())
         Using closer As Timer = MessageBoxCloser(), main As New XtraFormMain
             main.Show()
             Dim giveUp As Date = Now.AddSeconds(30)
@@ -38,13 +40,11 @@ Public Class FormTests
         Query("ALTER TABLE STOCKBROKER RENAME TO STOCKBROKER_GONE")
         Using closer As Timer = MessageBoxCloser()
             Using account As New XtraFormAccountEdit With {.StockbrokerCode = String.Empty}
-                account.Show()
-                Assert.False(account.Visible)
+                account.ShowDialog()
                 Assert.False(account.Result)
             End Using
             Using offering As New XtraFormBB With {.BBId = "1001"}
-                offering.Show()
-                Assert.False(offering.Visible)
+                offering.ShowDialog()
                 Assert.False(offering.Result)
             End Using
         End Using
