@@ -43,4 +43,40 @@ Friend Module DataFile
         End Using
     End Function
 
+    ''' <summary>
+    ''' Shows the main window and pumps its messages and its await continuations on this thread until
+    ''' done says so or 30 seconds pass. Mono's own context would post them to whichever thread made
+    ''' the first one, which an earlier test may have left.
+    ''' </summary>
+    Friend Sub ShowAndWait(main As Form, done As Func(Of Boolean))
+        Dim context As New PumpedContext
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(context)
+        main.Show()
+        Dim giveUp As Date = Now.AddSeconds(30)
+        Do While Not done() AndAlso Now < giveUp
+            Application.DoEvents()
+            context.RunPending()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private NotInheritable Class PumpedContext
+        Inherits Threading.SynchronizationContext
+
+        Private ReadOnly pending As New Concurrent.ConcurrentQueue(Of Action)
+
+        Public Overrides Sub Post(d As Threading.SendOrPostCallback, state As Object)
+            pending.Enqueue(Sub() d(state))
+        End Sub
+
+        Public Sub RunPending()
+            Dim work As Action = Nothing
+            Do While pending.TryDequeue(work)
+                work()
+            Loop
+        End Sub
+
+    End Class
+
 End Module

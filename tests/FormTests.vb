@@ -14,15 +14,8 @@ Public Class FormTests
         End Using
         Query("UPDATE BOOK_BUILDING SET BB_FR_DATE = NULL, BB_TO_DATE = NULL, PE_FR_DATE = NULL, PE_TO_DATE = NULL WHERE BB_ID = '1002'")
         Global.WelbeVio.My.MySettings.Default.AutoNetDataGet = NETDATA_MANUAL
-        ' The list's refresh goes on after its Await on a pool thread, whichever thread runs this test.
-        Threading.SynchronizationContext.SetSynchronizationContext(New Threading.SynchronizationContext())
         Using closer As Timer = MessageBoxCloser(), main As New XtraFormMain
-            main.Show()
-            Dim giveUp As Date = Now.AddSeconds(30)
-            Do While main.DataGridViewBBList.RowCount < 2 AndAlso Now < giveUp
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
+            ShowAndWait(main, Function() main.DataGridViewBBList.RowCount = 2)
             Assert.Equal("銘柄X", main.HyperLinkEditStockName.Text)
             main.DataGridViewBBList.Rows(1).Selected = True
             Assert.Equal("銘柄Y", main.HyperLinkEditStockName.Text)

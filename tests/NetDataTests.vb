@@ -61,13 +61,8 @@ Public Class NetDataTests
         Serve("ipomanager.txt", "99.0.0")
         Global.WelbeVio.My.MySettings.Default.AutoNetDataGet = NETDATA_AUTO
         Using main As New XtraFormMain
-            main.Show()
             Dim grid As DataGridView = main.DataGridViewBBList
-            Dim giveUp As Date = Now.AddSeconds(30)
-            Do While (grid.RowCount < 2 OrElse Not main.ToolStripMenuItemInfo.Available) AndAlso Now < giveUp
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
+            ShowAndWait(main, Function() grid.RowCount = 2 AndAlso main.ToolStripMenuItemInfo.Available)
             Assert.True(main.ToolStripMenuItemInfo.Available)
             Assert.Equal("本日締切", main.HyperLinkEditStockName.Text)
             Assert.Equal(1, main.FlowLayoutPanelEntry.Controls.Count)
