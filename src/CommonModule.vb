@@ -392,26 +392,24 @@ Module CommonModule
                                                                        Dim Row As New ArrayList
 
                                                                        ' Fields are appended in TXT_ constant order, so an
-                                                                       ' index into Row equals its TXT_ constant. The
-                                                                       ' literals 0 to 4 stand for TXT_BB_ID to
-                                                                       ' TXT_BUSINESS.
-                                                                       Row.Add(RecAry(0))
-                                                                       Row.Add(RecAry(1))
-                                                                       Row.Add(RecAry(2))
-                                                                       Row.Add(RecAry(3))
-                                                                       Row.Add(RecAry(4))
+                                                                       ' index into Row equals its TXT_ constant.
+                                                                       Row.Add(RecAry(TXT_BB_ID))
+                                                                       Row.Add(RecAry(TXT_PROCESSING))
+                                                                       Row.Add(RecAry(TXT_STOCK_NAME))
+                                                                       Row.Add(RecAry(TXT_MARKET_NAME))
+                                                                       Row.Add(RecAry(TXT_BUSINESS))
                                                                        ' yyyyMMdd has no culture-dependent parts, so the
                                                                        ' Nothing provider does not change the result. Each
                                                                        ' parsed value is a midnight date, which the
                                                                        ' equality checks against Today in IsCautionStance
                                                                        ' expect.
-                                                                       Row.Add(Date.ParseExact(RecAry(5), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(6), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(7), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(8), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(9), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(10), DATETIME_PARSE_FORMAT, Nothing))
-                                                                       Row.Add(Date.ParseExact(RecAry(11), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_PP_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_BB_FR_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_BB_TO_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_OP_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_PE_FR_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_PE_TO_DATE), DATETIME_PARSE_FORMAT, Nothing))
+                                                                       Row.Add(Date.ParseExact(RecAry(TXT_MARKET_DATE), DATETIME_PARSE_FORMAT, Nothing))
                                                                        Row.Add(RecAry(TXT_OFFER_NUMBER))
                                                                        Row.Add(RecAry(TXT_SALE_NUMBER))
                                                                        Row.Add(RecAry(TXT_OA_NUMBER))
@@ -446,9 +444,9 @@ Module CommonModule
                                                                        Dim RecAry() As String = Buffer2.Split(Chr(9))
                                                                        Dim Row As New ArrayList
 
-                                                                       Row.Add(RecAry(0))
-                                                                       Row.Add(RecAry(1))
-                                                                       Row.Add(RecAry(2))
+                                                                       Row.Add(RecAry(AS_TXT_BB_ID))
+                                                                       Row.Add(RecAry(AS_TXT_STOCKBROKER_CODE))
+                                                                       Row.Add(RecAry(AS_TXT_ALLOT_NUMBER))
 
                                                                        AllotStockbrokerList.Add(Row)
 
