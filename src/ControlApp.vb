@@ -115,41 +115,41 @@ Public Class ControlApp
             For i As Integer = 0 To bookBuildingList.Rows.Count - 1
                 Dim bookBuildingRow As DataSetApp.BookBuildingRow = CType(bookBuildingList.Rows(i), DataSetApp.BookBuildingRow)
                 Dim bookBuildingComputedRow As DataRow = bookBuildingTable.NewRow()
-                bookBuildingComputedRow(0) = bookBuildingRow.BBID
-                bookBuildingComputedRow(1) = bookBuildingRow.StopFlag
+                bookBuildingComputedRow(COL_BB_ID) = bookBuildingRow.BBID
+                bookBuildingComputedRow(COL_STOP_FLAG) = bookBuildingRow.StopFlag
 
                 'DateTimeオブジェクトで設定
-                bookBuildingComputedRow(2) = bookBuildingRow.MarketDate
-                bookBuildingComputedRow(3) = bookBuildingRow.MarketName
-                bookBuildingComputedRow(4) = bookBuildingRow.StockName
+                bookBuildingComputedRow(COL_MARKET_DATE) = bookBuildingRow.MarketDate
+                bookBuildingComputedRow(COL_MARKET_NAME) = bookBuildingRow.MarketName
+                bookBuildingComputedRow(COL_STOCK_NAME) = bookBuildingRow.StockName
 
                 'BrockBuilding期間
                 If String.Empty.Equals(bookBuildingRow.BBRFDate) Then
-                    bookBuildingComputedRow(5) = String.Empty
+                    bookBuildingComputedRow(COL_FR_DATE) = String.Empty
                 Else
-                    bookBuildingComputedRow(5) = String.Format("{0} - {1}", _
+                    bookBuildingComputedRow(COL_FR_DATE) = String.Format("{0} - {1}", _
                                                              DateFormatParse(bookBuildingRow.BBRFDate, "MM/dd"), _
                                                              DateFormatParse(bookBuildingRow.BBTODate, "MM/dd"))
                 End If
 
                 '仮条件
                 If String.Empty.Equals(bookBuildingRow.PPFRPrice) Then
-                    bookBuildingComputedRow(6) = String.Empty
+                    bookBuildingComputedRow(COL_PP_PRICE) = String.Empty
                 Else
-                    bookBuildingComputedRow(6) = String.Format("{0} - {1}", _
+                    bookBuildingComputedRow(COL_PP_PRICE) = String.Format("{0} - {1}", _
                                                            DecimalFormatParse(bookBuildingRow.PPFRPrice, "#,0"), _
                                                            DecimalFormatParse(bookBuildingRow.PPTOPrice, "#,0"))
                 End If
 
                 '3桁区切りに書式変更
-                bookBuildingComputedRow(7) = DecimalFormatParse(bookBuildingRow.OfferPrice, "#,0")
-                bookBuildingComputedRow(8) = bookBuildingRow.ForecastRank
-                bookBuildingComputedRow(9) = DecimalFormatParse(bookBuildingRow.OpeningPrice, "#,0")
+                bookBuildingComputedRow(COL_OFFER_PRICE) = DecimalFormatParse(bookBuildingRow.OfferPrice, "#,0")
+                bookBuildingComputedRow(COL_FORECAST_RANK) = bookBuildingRow.ForecastRank
+                bookBuildingComputedRow(COL_OPENING_PRIC) = DecimalFormatParse(bookBuildingRow.OpeningPrice, "#,0")
 
                 'DateTimeオブジェクトで設定
-                bookBuildingComputedRow(10) = If(IsDate(bookBuildingRow.BBRFDate), CDate(bookBuildingRow.BBRFDate), Nothing)
-                bookBuildingComputedRow(11) = If(IsDate(bookBuildingRow.BBTODate), CDate(bookBuildingRow.BBTODate), Nothing)
-                bookBuildingComputedRow(12) = If(IsDate(bookBuildingRow.PETODate), CDate(bookBuildingRow.PETODate), Nothing)
+                bookBuildingComputedRow(COL_BBFR_DATE) = If(IsDate(bookBuildingRow.BBRFDate), CDate(bookBuildingRow.BBRFDate), Nothing)
+                bookBuildingComputedRow(COL_BBTO_DATE) = If(IsDate(bookBuildingRow.BBTODate), CDate(bookBuildingRow.BBTODate), Nothing)
+                bookBuildingComputedRow(COL_PETO_DATE) = If(IsDate(bookBuildingRow.PETODate), CDate(bookBuildingRow.PETODate), Nothing)
 
                 'EntryAccountに存在しない口座はempty
                 Dim entryAccountList As DataSetApp.EntryAccountDataTable = modelApp.SelectEntryAccountList(bookBuildingRow.BBID)
