@@ -733,23 +733,23 @@ Public Class ControlApp
             ' import commits or rolls back as one transaction.
             For i As Integer = 0 To _BookBuildingList.Count - 1
                 Dim entry As DataSetApp.BookBuildingRow = _
-                    modelCommon.SelectBookBuilding(CStr(_BookBuildingList(i)(0)))
+                    modelCommon.SelectBookBuilding(CStr(_BookBuildingList(i)(TXT_BB_ID)))
 
-                ' Position 1 holds "D" for a record to delete, "N" for a stopped offering, or
+                ' TXT_PROCESSING holds "D" for a record to delete, "N" for a stopped offering, or
                 ' another value. Delete is checked first, so a "D" record is never inserted even
                 ' if it is not stored yet.
-                If _BookBuildingList(i)(1) = "D" Then
-                    modelCommon.DeleteBookBuilding(CStr(_BookBuildingList(i)(0)))
-                    modelCommon.DeleteAllotStockbroker(CStr(_BookBuildingList(i)(0)))
+                If _BookBuildingList(i)(TXT_PROCESSING) = "D" Then
+                    modelCommon.DeleteBookBuilding(CStr(_BookBuildingList(i)(TXT_BB_ID)))
+                    modelCommon.DeleteAllotStockbroker(CStr(_BookBuildingList(i)(TXT_BB_ID)))
                 ElseIf IsNothing(entry) = True Then
                     BookBuildingInsert(_BookBuildingList, i)
-                    AllotStockbrokerInsert(_AllotStockbroker, CStr(_BookBuildingList(i)(0)))
-                ElseIf entry.BBRev <> _BookBuildingList(i)(18) Then
+                    AllotStockbrokerInsert(_AllotStockbroker, CStr(_BookBuildingList(i)(TXT_BB_ID)))
+                ElseIf entry.BBRev <> _BookBuildingList(i)(TXT_BB_REV) Then
                     ' Old allotments are removed before the new set is inserted, so no stale
                     ' broker rows for this BBID survive.
-                    modelCommon.DeleteAllotStockbroker(CStr(_BookBuildingList(i)(0)))
+                    modelCommon.DeleteAllotStockbroker(CStr(_BookBuildingList(i)(TXT_BB_ID)))
                     BookBuildingUpdate(_BookBuildingList, i)
-                    AllotStockbrokerInsert(_AllotStockbroker, CStr(_BookBuildingList(i)(0)))
+                    AllotStockbrokerInsert(_AllotStockbroker, CStr(_BookBuildingList(i)(TXT_BB_ID)))
                 End If
             Next
 
@@ -771,40 +771,40 @@ Public Class ControlApp
 
         Dim bookBuildingTable As New DataSetApp.BookBuildingDataTable
         Dim bookBuilding As DataSetApp.BookBuildingRow = CType(bookBuildingTable.NewRow(), DataSetApp.BookBuildingRow)
-        bookBuilding.BBID = CStr(_BookBuildingList(_index)(0))
-        bookBuilding.StockName = CStr(_BookBuildingList(_index)(2))
-        bookBuilding.MarketName = CStr(_BookBuildingList(_index)(3))
-        bookBuilding.Business = CStr(_BookBuildingList(_index)(4))
-        bookBuilding.PPDate = CStr(_BookBuildingList(_index)(5))
-        bookBuilding.BBRFDate = CStr(_BookBuildingList(_index)(6))
-        bookBuilding.BBTODate = CStr(_BookBuildingList(_index)(7))
-        bookBuilding.OPDate = CStr(_BookBuildingList(_index)(8))
-        bookBuilding.PEFRDate = CStr(_BookBuildingList(_index)(9))
-        bookBuilding.PETODate = CStr(_BookBuildingList(_index)(10))
-        bookBuilding.MarketDate = CStr(_BookBuildingList(_index)(11))
-        bookBuilding.OfferNumber = CStr(_BookBuildingList(_index)(12))
-        bookBuilding.SaleNumber = CStr(_BookBuildingList(_index)(13))
-        bookBuilding.OANumber = CStr(_BookBuildingList(_index)(14))
-        bookBuilding.PPFRPrice = CStr(_BookBuildingList(_index)(15))
-        bookBuilding.PPTOPrice = CStr(_BookBuildingList(_index)(16))
-        bookBuilding.OfferPrice = CStr(_BookBuildingList(_index)(17))
+        bookBuilding.BBID = CStr(_BookBuildingList(_index)(TXT_BB_ID))
+        bookBuilding.StockName = CStr(_BookBuildingList(_index)(TXT_STOCK_NAME))
+        bookBuilding.MarketName = CStr(_BookBuildingList(_index)(TXT_MARKET_NAME))
+        bookBuilding.Business = CStr(_BookBuildingList(_index)(TXT_BUSINESS))
+        bookBuilding.PPDate = CStr(_BookBuildingList(_index)(TXT_PP_DATE))
+        bookBuilding.BBRFDate = CStr(_BookBuildingList(_index)(TXT_BB_FR_DATE))
+        bookBuilding.BBTODate = CStr(_BookBuildingList(_index)(TXT_BB_TO_DATE))
+        bookBuilding.OPDate = CStr(_BookBuildingList(_index)(TXT_OP_DATE))
+        bookBuilding.PEFRDate = CStr(_BookBuildingList(_index)(TXT_PE_FR_DATE))
+        bookBuilding.PETODate = CStr(_BookBuildingList(_index)(TXT_PE_TO_DATE))
+        bookBuilding.MarketDate = CStr(_BookBuildingList(_index)(TXT_MARKET_DATE))
+        bookBuilding.OfferNumber = CStr(_BookBuildingList(_index)(TXT_OFFER_NUMBER))
+        bookBuilding.SaleNumber = CStr(_BookBuildingList(_index)(TXT_SALE_NUMBER))
+        bookBuilding.OANumber = CStr(_BookBuildingList(_index)(TXT_OA_NUMBER))
+        bookBuilding.PPFRPrice = CStr(_BookBuildingList(_index)(TXT_PP_PRICE_FROM))
+        bookBuilding.PPTOPrice = CStr(_BookBuildingList(_index)(TXT_PP_PRICE_TO))
+        bookBuilding.OfferPrice = CStr(_BookBuildingList(_index)(TXT_OFFER_PRICE))
         ' A newly imported record starts with an empty comment, NetLinkFlag "1" and ViewFlag "0".
         bookBuilding.Comment = String.Empty
         bookBuilding.NetLinkFlag = "1"
-        bookBuilding.BBRev = CStr(_BookBuildingList(_index)(18))
+        bookBuilding.BBRev = CStr(_BookBuildingList(_index)(TXT_BB_REV))
         bookBuilding.ViewFlag = "0"
-        bookBuilding.Unit = CStr(_BookBuildingList(_index)(19))
-        ' Only "N" in position 1 stores StopFlag "1". Any other value stores "0".
-        If _BookBuildingList(_index)(1) = "N" Then
+        bookBuilding.Unit = CStr(_BookBuildingList(_index)(TXT_UNIT))
+        ' Only "N" in TXT_PROCESSING stores StopFlag "1". Any other value stores "0".
+        If _BookBuildingList(_index)(TXT_PROCESSING) = "N" Then
             bookBuilding.StopFlag = "1"
         Else
             bookBuilding.StopFlag = "0"
         End If
-        bookBuilding.ForecastRank = CStr(_BookBuildingList(_index)(20))
-        bookBuilding.FCFRPriceRate = CStr(_BookBuildingList(_index)(21))
-        bookBuilding.FCTOPriceRate = CStr(_BookBuildingList(_index)(22))
-        bookBuilding.BreakingRate = CStr(_BookBuildingList(_index)(23))
-        bookBuilding.OpeningPrice = CStr(_BookBuildingList(_index)(24))
+        bookBuilding.ForecastRank = CStr(_BookBuildingList(_index)(TXT_FORECAST_RANK))
+        bookBuilding.FCFRPriceRate = CStr(_BookBuildingList(_index)(TXT_FC_FR_PRICE_RATE))
+        bookBuilding.FCTOPriceRate = CStr(_BookBuildingList(_index)(TXT_FC_TO_PRICE_RATE))
+        bookBuilding.BreakingRate = CStr(_BookBuildingList(_index)(TXT_BREAKING_RATE))
+        bookBuilding.OpeningPrice = CStr(_BookBuildingList(_index)(TXT_OPENING_PRICE))
         modelCommon.InsertBookBuilding(bookBuilding)
     End Sub
 
@@ -818,35 +818,35 @@ Public Class ControlApp
 
         Dim bookBuildingTable As New DataSetApp.BookBuildingDataTable
         Dim bookBuilding As DataSetApp.BookBuildingRow = CType(bookBuildingTable.NewRow(), DataSetApp.BookBuildingRow)
-        bookBuilding.BBID = CStr(_BookBuildingList(_index)(0))
-        bookBuilding.StockName = CStr(_BookBuildingList(_index)(2))
-        bookBuilding.MarketName = CStr(_BookBuildingList(_index)(3))
-        bookBuilding.Business = CStr(_BookBuildingList(_index)(4))
-        bookBuilding.PPDate = CStr(_BookBuildingList(_index)(5))
-        bookBuilding.BBRFDate = CStr(_BookBuildingList(_index)(6))
-        bookBuilding.BBTODate = CStr(_BookBuildingList(_index)(7))
-        bookBuilding.OPDate = CStr(_BookBuildingList(_index)(8))
-        bookBuilding.PEFRDate = CStr(_BookBuildingList(_index)(9))
-        bookBuilding.PETODate = CStr(_BookBuildingList(_index)(10))
-        bookBuilding.MarketDate = CStr(_BookBuildingList(_index)(11))
-        bookBuilding.OfferNumber = CStr(_BookBuildingList(_index)(12))
-        bookBuilding.SaleNumber = CStr(_BookBuildingList(_index)(13))
-        bookBuilding.OANumber = CStr(_BookBuildingList(_index)(14))
-        bookBuilding.PPFRPrice = CStr(_BookBuildingList(_index)(15))
-        bookBuilding.PPTOPrice = CStr(_BookBuildingList(_index)(16))
-        bookBuilding.OfferPrice = CStr(_BookBuildingList(_index)(17))
-        bookBuilding.BBRev = CStr(_BookBuildingList(_index)(18))
-        bookBuilding.Unit = CStr(_BookBuildingList(_index)(19))
-        If _BookBuildingList(_index)(1) = "N" Then
+        bookBuilding.BBID = CStr(_BookBuildingList(_index)(TXT_BB_ID))
+        bookBuilding.StockName = CStr(_BookBuildingList(_index)(TXT_STOCK_NAME))
+        bookBuilding.MarketName = CStr(_BookBuildingList(_index)(TXT_MARKET_NAME))
+        bookBuilding.Business = CStr(_BookBuildingList(_index)(TXT_BUSINESS))
+        bookBuilding.PPDate = CStr(_BookBuildingList(_index)(TXT_PP_DATE))
+        bookBuilding.BBRFDate = CStr(_BookBuildingList(_index)(TXT_BB_FR_DATE))
+        bookBuilding.BBTODate = CStr(_BookBuildingList(_index)(TXT_BB_TO_DATE))
+        bookBuilding.OPDate = CStr(_BookBuildingList(_index)(TXT_OP_DATE))
+        bookBuilding.PEFRDate = CStr(_BookBuildingList(_index)(TXT_PE_FR_DATE))
+        bookBuilding.PETODate = CStr(_BookBuildingList(_index)(TXT_PE_TO_DATE))
+        bookBuilding.MarketDate = CStr(_BookBuildingList(_index)(TXT_MARKET_DATE))
+        bookBuilding.OfferNumber = CStr(_BookBuildingList(_index)(TXT_OFFER_NUMBER))
+        bookBuilding.SaleNumber = CStr(_BookBuildingList(_index)(TXT_SALE_NUMBER))
+        bookBuilding.OANumber = CStr(_BookBuildingList(_index)(TXT_OA_NUMBER))
+        bookBuilding.PPFRPrice = CStr(_BookBuildingList(_index)(TXT_PP_PRICE_FROM))
+        bookBuilding.PPTOPrice = CStr(_BookBuildingList(_index)(TXT_PP_PRICE_TO))
+        bookBuilding.OfferPrice = CStr(_BookBuildingList(_index)(TXT_OFFER_PRICE))
+        bookBuilding.BBRev = CStr(_BookBuildingList(_index)(TXT_BB_REV))
+        bookBuilding.Unit = CStr(_BookBuildingList(_index)(TXT_UNIT))
+        If _BookBuildingList(_index)(TXT_PROCESSING) = "N" Then
             bookBuilding.StopFlag = "1"
         Else
             bookBuilding.StopFlag = "0"
         End If
-        bookBuilding.ForecastRank = CStr(_BookBuildingList(_index)(20))
-        bookBuilding.FCFRPriceRate = CStr(_BookBuildingList(_index)(21))
-        bookBuilding.FCTOPriceRate = CStr(_BookBuildingList(_index)(22))
-        bookBuilding.BreakingRate = CStr(_BookBuildingList(_index)(23))
-        bookBuilding.OpeningPrice = CStr(_BookBuildingList(_index)(24))
+        bookBuilding.ForecastRank = CStr(_BookBuildingList(_index)(TXT_FORECAST_RANK))
+        bookBuilding.FCFRPriceRate = CStr(_BookBuildingList(_index)(TXT_FC_FR_PRICE_RATE))
+        bookBuilding.FCTOPriceRate = CStr(_BookBuildingList(_index)(TXT_FC_TO_PRICE_RATE))
+        bookBuilding.BreakingRate = CStr(_BookBuildingList(_index)(TXT_BREAKING_RATE))
+        bookBuilding.OpeningPrice = CStr(_BookBuildingList(_index)(TXT_OPENING_PRICE))
         modelApp.UpdateBookBuildingNetData(bookBuilding)
     End Sub
 
@@ -859,13 +859,12 @@ Public Class ControlApp
         Dim modelCommon As New ModelCommon(DataAccessObject)
 
         For i As Integer = 0 To _AllotStockbroker.Count - 1
-            ' Only allotment records whose position 0 matches this BBID are inserted. Position 1
-            ' is the broker code and position 2 the allotted number.
-            If _AllotStockbroker(i)(0) = _BBID Then
+            ' Only allotment records whose BBID matches this BBID are inserted.
+            If _AllotStockbroker(i)(AS_TXT_BB_ID) = _BBID Then
                 Dim AllotStockbroker As DataSetApp.AllotStockbrokerRow = CType(New DataSetApp.AllotStockbrokerDataTable().NewRow(), DataSetApp.AllotStockbrokerRow)
-                AllotStockbroker.BBID = CStr(_AllotStockbroker(i)(0))
-                AllotStockbroker.StockbrokerCode = CStr(_AllotStockbroker(i)(1))
-                AllotStockbroker.AllotNumber = CStr(_AllotStockbroker(i)(2))
+                AllotStockbroker.BBID = CStr(_AllotStockbroker(i)(AS_TXT_BB_ID))
+                AllotStockbroker.StockbrokerCode = CStr(_AllotStockbroker(i)(AS_TXT_STOCKBROKER_CODE))
+                AllotStockbroker.AllotNumber = CStr(_AllotStockbroker(i)(AS_TXT_ALLOT_NUMBER))
                 modelCommon.InsertAllotStockbroker(AllotStockbroker)
             End If
         Next
