@@ -379,7 +379,7 @@ Public Class ControlApp
             For i As Integer = 0 To stockbrokerList.Rows.Count - 1
                 Dim stockbroker As DataSetApp.DataTableStockbrokerRow = CType(stockbrokerList.Rows(i), DataSetApp.DataTableStockbrokerRow)
                 ' The broker with code ZZ00000 gets no row in the allocation list.
-                If stockbroker.StockbrokerCode <> "ZZ00000" Then
+                If stockbroker.StockbrokerCode <> OTHER_STOCKBROKER_CODE Then
                     Dim stockbrokerAllocation As DataSetApp.StockbrokerAllocationRow = CType(stockbrokerAllocationTable.NewRow, DataSetApp.StockbrokerAllocationRow)
                     stockbrokerAllocation.StockbrokerCode = stockbroker.StockbrokerCode
 
