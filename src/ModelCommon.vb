@@ -527,23 +527,22 @@ Public Class ModelCommon
             .Append("FROM   BOOK_BUILDING ")
             .Append("WHERE  BB_ID >= @BBID")
         End With
-        ' This floor must stay equal to the fallback value returned below. Ids under it are
-        ' ignored, so the result never drops beneath it.
-        myCommand.Parameters.Add("@BBID", SqlDbType.NVarChar).Value = ParameterStringSet("90000000001", 0)
+        ' Ids under this floor are ignored, so the result never drops beneath it.
+        myCommand.Parameters.Add("@BBID", SqlDbType.NVarChar).Value = ParameterStringSet(MANUAL_ENTRY_MIN_BBID, 0)
         myCommand.CommandText = mySelectQuery.ToString
         dt = MyBase.GetDataTable(myCommand)
 
         ' MAX over no matching rows still yields one row holding NULL, so this branch is rarely
         ' taken. The NULL arrives as an empty string and falls through to the IsNumeric check.
         If dt.Rows.Count = 0 Then
-            Return "90000000001"
+            Return MANUAL_ENTRY_MIN_BBID
         Else
             If IsNumeric(dt.Rows(0)("BB_ID").ToString) Then
                 ' CLng is needed here because an eleven-digit id is beyond the Integer range and
                 ' CInt would overflow.
                 Return (CLng(dt.Rows(0)("BB_ID").ToString) + 1).ToString()
             Else
-                Return "90000000001"
+                Return MANUAL_ENTRY_MIN_BBID
             End If
         End If
 
