@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors.Controls
 ''' <summary>
 ''' Main window. It lists the IPO schedule, shows the selected offering's details, and shows one
 ''' entry panel per brokerage account. Grid column layout for N accounts: 0 id, 1 result flag, 2-9
-''' visible data, 10 and 11 BB period from/to, 12 unit, 13..12+N account stances (hidden),
+''' visible data, 10 and 11 BB period from/to, 12 purchase period end, 13..12+N account stances (hidden),
 ''' 13+N..12+2N entry timestamps, last column N itself. Example with N = 3: stances in 13-15,
 ''' timestamps in 16-18, count in 19.
 ''' </summary>
@@ -46,16 +46,15 @@ Public Class XtraFormMain
     Private Sub DataGridViewBBList_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridViewBBList.CellFormatting
 
         '色をセットする
-        If DataGridViewBBList.Item(1, e.RowIndex).Value.ToString = "1" Then
+        If DataGridViewBBList.Item(COL_STOP_FLAG, e.RowIndex).Value.ToString = "1" Then
             ' A result flag of "1" greys the whole row out.
             e.CellStyle.ForeColor = Color.Silver
         Else
             e.CellStyle.ForeColor = Color.Black
         End If
 
-        ' Column 8 holds the forecast rank. It is coloured the same way as the rank label in the
-        ' detail panel.
-        If e.ColumnIndex = 8 Then
+        ' The forecast rank is coloured the same way as the rank label in the detail panel.
+        If e.ColumnIndex = COL_FORECAST_RANK Then
             e.CellStyle.ForeColor = GetRankForeColor(e.Value.ToString)
             e.FormattingApplied = True
 
@@ -66,19 +65,18 @@ Public Class XtraFormMain
 
         ' This matches only the entry timestamp columns, from 13+N up to but not including the
         ' count column.
-        If e.ColumnIndex > 12 + AccontCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
+        If e.ColumnIndex > COL_FIXING_INDEX + AccontCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
 
             '取引スタンス名
-            If e.ColumnIndex >= 12 + AccontCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And e.Value.ToString = "" = False Then
+            If e.ColumnIndex >= COL_FIXING_INDEX + AccontCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And e.Value.ToString = "" = False Then
                 ' The stance for timestamp column c sits N columns to the left. Example with N =
                 ' 3: column 17 reads its stance from column 14. A non-empty timestamp cell is
-                ' replaced by the stance name built from that stance and the BB period in columns
-                ' 10 and 11.
-                e.Value = GetStanceName(DataGridViewBBList.Item(e.ColumnIndex - AccontCount, e.RowIndex).Value.ToString, DataGridViewBBList.Item(10, e.RowIndex).Value, DataGridViewBBList.Item(11, e.RowIndex).Value)
+                ' replaced by the stance name built from that stance and the BB period columns.
+                e.Value = GetStanceName(DataGridViewBBList.Item(e.ColumnIndex - AccontCount, e.RowIndex).Value.ToString, DataGridViewBBList.Item(COL_BBFR_DATE, e.RowIndex).Value, DataGridViewBBList.Item(COL_BBTO_DATE, e.RowIndex).Value)
             End If
 
             'スタンス情報をフォント色
-            Select Case IsCautionStance(DataGridViewBBList.Item(e.ColumnIndex - AccontCount, e.RowIndex).Value.ToString, DataGridViewBBList.Item(11, e.RowIndex).Value, DataGridViewBBList.Item(12, e.RowIndex).Value)
+            Select Case IsCautionStance(DataGridViewBBList.Item(e.ColumnIndex - AccontCount, e.RowIndex).Value.ToString, DataGridViewBBList.Item(COL_BBTO_DATE, e.RowIndex).Value, DataGridViewBBList.Item(COL_PETO_DATE, e.RowIndex).Value)
                 Case "1"
                     e.CellStyle.ForeColor = Color.Moccasin
                     e.CellStyle.SelectionForeColor = Color.Moccasin
@@ -108,11 +106,11 @@ Public Class XtraFormMain
 
         If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
 
-        ' Rows whose id compares below "90000000001" do not open the editor.
-        If DataGridViewBBList.SelectedRows(0).Cells(0).Value < "90000000001" Then Exit Sub
+        ' Rows whose id compares below MANUAL_ENTRY_MIN_BBID do not open the editor.
+        If DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value < MANUAL_ENTRY_MIN_BBID Then Exit Sub
 
         Dim xfm As New XtraFormBB
-        xfm.BBId = DataGridViewBBList.SelectedRows(0).Cells(0).Value
+        xfm.BBId = DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value
         xfm.ShowDialog(Me)
         xfm.Dispose()
 
@@ -139,7 +137,7 @@ Public Class XtraFormMain
         If DataGridViewBBList.RowCount <= 0 Then Exit Sub
 
         For i As Integer = 0 To DataGridViewBBList.RowCount - 1
-            If DataGridViewBBList.Rows(i).Cells(0).Value = BBid Then
+            If DataGridViewBBList.Rows(i).Cells(COL_BB_ID).Value = BBid Then
                 DataGridViewBBList.Rows(i).Selected = True
                 bFlg = True
                 Exit For
@@ -199,7 +197,7 @@ Public Class XtraFormMain
         End If
 
         Dim cApp As New ControlApp
-        Dim ds As DataSet = cApp.GetEntryList_BookBuilding(DataGridViewBBList.SelectedRows(0).Cells(0).Value)
+        Dim ds As DataSet = cApp.GetEntryList_BookBuilding(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value)
         Dim dtAccount As DataSetApp.EntryAccountDataTable = ds.Tables("EntryAccount")
         Dim dtBB As DataSetApp.BookBuildingDataTable = ds.Tables("BookBuilding")
         ' The detail query is expected to return the selected offering as its first BookBuilding
@@ -304,7 +302,7 @@ Public Class XtraFormMain
         For i As Integer = 0 To dtAccount.Rows.Count - 1
             Dim rowAccount As DataSetApp.EntryAccountRow = dtAccount.Rows(i)
             Dim user As New UserControlAccount
-            user.BBID = DataGridViewBBList.SelectedRows(0).Cells(0).Value
+            user.BBID = DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value
             user.AccountID = rowAccount.AccountID
             user.AccountName = rowAccount.AccountName
 
@@ -377,8 +375,8 @@ Public Class XtraFormMain
         ' The stance column is 13 + i, and its timestamp column is N further right. Example with i
         ' = 1 and N = 3: the stance goes in 14 and Now goes in 17. N is read from row 0, which
         ' holds the same count in every row.
-        DataGridViewBBList.SelectedRows(0).Cells(CInt(user.Tag) + 12 + 1).Value = rowEntry.Stance
-        Dim lastcolumnPos As Integer = CInt(user.Tag) + 12 + 1 + CInt(DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, 0).Value.ToString)
+        DataGridViewBBList.SelectedRows(0).Cells(CInt(user.Tag) + COL_FIXING_INDEX + 1).Value = rowEntry.Stance
+        Dim lastcolumnPos As Integer = CInt(user.Tag) + COL_FIXING_INDEX + 1 + CInt(DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, 0).Value.ToString)
         DataGridViewBBList.SelectedRows(0).Cells(lastcolumnPos).Value = Now
 
     End Sub
@@ -392,7 +390,7 @@ Public Class XtraFormMain
         Dim cApp As New ControlApp
         ' The trimmed comment is saved for the selected offering whenever the box loses focus
         ' after editing.
-        cApp.SetBookBuildingComment(DataGridViewBBList.SelectedRows(0).Cells(0).Value, TextEditBBComment.Text.Trim)
+        cApp.SetBookBuildingComment(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value, TextEditBBComment.Text.Trim)
 
     End Sub
 
@@ -479,7 +477,7 @@ Public Class XtraFormMain
         Dim xint As Integer = DataGridViewBBList.SelectedRows(0).Index
 
         Dim cApp As New ControlApp
-        cApp.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(0).Value, "Archive")
+        cApp.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value, "Archive")
 
         '全件更新
         BookBuildingRefresh(False, True, False)
@@ -833,33 +831,33 @@ Public Class XtraFormMain
             Me.DataGridViewBBList.DataSource = ds.Tables("BookBuilding")
 
             '一覧の非表示設定
-            Me.DataGridViewBBList.Columns(0).Visible = False    'BBId
-            Me.DataGridViewBBList.Columns(1).Visible = False    '結果
-            Me.DataGridViewBBList.Columns(2).Width = 50         '申込締切
-            Me.DataGridViewBBList.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(2).DefaultCellStyle.Format = "M/d"
-            Me.DataGridViewBBList.Columns(3).Width = 50         '受渡日
-            Me.DataGridViewBBList.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(4).Width = 160        '銘柄データ
-            Me.DataGridViewBBList.Columns(5).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter    '市場
-            Me.DataGridViewBBList.Columns(6).Width = 120        '上場予定日
-            Me.DataGridViewBBList.Columns(6).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(7).Width = 70         '公募価格 
-            Me.DataGridViewBBList.Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(8).Width = 50         '予想
-            Me.DataGridViewBBList.Columns(8).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(9).Width = 70         '初値 
-            Me.DataGridViewBBList.Columns(9).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            Me.DataGridViewBBList.Columns(10).Visible = False   'BB期間ＦＲ
-            Me.DataGridViewBBList.Columns(11).Visible = False   'BB期間ＴＯ
-            Me.DataGridViewBBList.Columns(12).Visible = False   '購入単位数
+            Me.DataGridViewBBList.Columns(COL_BB_ID).Visible = False
+            Me.DataGridViewBBList.Columns(COL_STOP_FLAG).Visible = False
+            Me.DataGridViewBBList.Columns(COL_MARKET_DATE).Width = 50
+            Me.DataGridViewBBList.Columns(COL_MARKET_DATE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_MARKET_DATE).DefaultCellStyle.Format = "M/d"
+            Me.DataGridViewBBList.Columns(COL_MARKET_NAME).Width = 50
+            Me.DataGridViewBBList.Columns(COL_MARKET_NAME).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_STOCK_NAME).Width = 160
+            Me.DataGridViewBBList.Columns(COL_FR_DATE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_PP_PRICE).Width = 120
+            Me.DataGridViewBBList.Columns(COL_PP_PRICE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_OFFER_PRICE).Width = 70
+            Me.DataGridViewBBList.Columns(COL_OFFER_PRICE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_FORECAST_RANK).Width = 50
+            Me.DataGridViewBBList.Columns(COL_FORECAST_RANK).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_OPENING_PRIC).Width = 70
+            Me.DataGridViewBBList.Columns(COL_OPENING_PRIC).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            Me.DataGridViewBBList.Columns(COL_BBFR_DATE).Visible = False
+            Me.DataGridViewBBList.Columns(COL_BBTO_DATE).Visible = False
+            Me.DataGridViewBBList.Columns(COL_PETO_DATE).Visible = False
             ' The account stance columns stay hidden. Their values show through the timestamp
             ' columns in CellFormatting.
             For i As Integer = 0 To dtAccount.Rows.Count - 1    '口座名
                 Me.DataGridViewBBList.Columns(13 + i).Visible = False
             Next
             For i As Integer = 0 To dtAccount.Rows.Count - 1    '申込み日時
-                Me.DataGridViewBBList.Columns(12 + dtAccount.Rows.Count + 1 + i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                Me.DataGridViewBBList.Columns(COL_FIXING_INDEX + dtAccount.Rows.Count + 1 + i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             Next
             Me.DataGridViewBBList.Columns(Me.DataGridViewBBList.ColumnCount - 1).Visible = False   '口座総数
 
