@@ -444,11 +444,11 @@ Public Class XtraFormMain
 
 
         '初期化
-        If My.Settings.AutoNetDataGet = "0" Then
+        If My.Settings.AutoNetDataGet = NETDATA_AUTO Then
             '全件更新
             BookBuildingRefresh(True, True, True)
         Else
-            ' A setting of "0" fetches network data on start. Any other value loads only local
+            ' NETDATA_AUTO fetches network data on start. Any other value loads only local
             ' data.
             BookBuildingRefresh(False, True, True)
         End If
