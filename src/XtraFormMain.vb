@@ -474,8 +474,6 @@ Public Class XtraFormMain
 
         If DataGridViewBBList.RowCount = 0 Or DataGridViewBBList.SelectedRows.Count = 0 Then Exit Sub
 
-        Dim xint As Integer = DataGridViewBBList.SelectedRows(0).Index
-
         Dim cApp As New ControlApp
         cApp.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value, "Archive")
 
