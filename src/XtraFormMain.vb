@@ -510,8 +510,8 @@ Public Class XtraFormMain
 
         Me.DataGridViewBBList.Focus()
 
-        Dim xfName As String
-        Dim xfFileName As String
+        Dim oldDatabaseFile As String
+        Dim oldDatabaseFileName As String
 
         'ダイアログボックスのタイトルを指定する
         OpenFileDialogDatabase.Title = "データファイルを開く"
@@ -530,8 +530,8 @@ Public Class XtraFormMain
         End If
 
         ' The current path is kept, so a file that cannot be upgraded can be backed out.
-        xfName = CommonClass.DatabaseFile
-        xfFileName = CommonClass.DatabaseFileName
+        oldDatabaseFile = CommonClass.DatabaseFile
+        oldDatabaseFileName = CommonClass.DatabaseFileName
 
         CommonClass.DatabaseFile = OpenFileDialogDatabase.FileName
         CommonClass.DatabaseFileName = System.IO.Path.GetFileName(OpenFileDialogDatabase.FileName)
@@ -549,8 +549,8 @@ Public Class XtraFormMain
         Catch ex As Exception
 
             ' The previous data file is put back and the list is reloaded from it.
-            CommonClass.DatabaseFile = xfName
-            CommonClass.DatabaseFileName = xfFileName
+            CommonClass.DatabaseFile = oldDatabaseFile
+            CommonClass.DatabaseFileName = oldDatabaseFileName
 
             '全件更新
             BookBuildingRefresh(False, True, True)
@@ -613,8 +613,8 @@ Public Class XtraFormMain
 
         End Try
 
-        Dim xfName As String = CommonClass.DatabaseFile
-        Dim xfFileName As String = CommonClass.DatabaseFileName
+        Dim oldDatabaseFile As String = CommonClass.DatabaseFile
+        Dim oldDatabaseFileName As String = CommonClass.DatabaseFileName
 
         ' After copying, the app switches to working on the new copy.
         CommonClass.DatabaseFile = SaveFileDialogDatabase.FileName
@@ -627,8 +627,8 @@ Public Class XtraFormMain
             My.Settings.Save()
         Catch ex As Exception
 
-            CommonClass.DatabaseFile = xfName
-            CommonClass.DatabaseFileName = xfFileName
+            CommonClass.DatabaseFile = oldDatabaseFile
+            CommonClass.DatabaseFileName = oldDatabaseFileName
 
             '全件更新
             BookBuildingRefresh(False, True, True)
