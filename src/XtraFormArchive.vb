@@ -28,8 +28,8 @@ Public Class XtraFormArchive
         Dim nRow As Integer = DataGridViewBBList.SelectedRows(0).Index
 
         Dim objControl As New ControlApp
-        ' Column 0 is hidden and identifies the entry to restore.
-        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(0).Value, "Active")
+        ' The hidden id column identifies the entry to restore.
+        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value, "Active")
 
         OrderDirtyFlag = True
 
@@ -67,7 +67,7 @@ Public Class XtraFormArchive
         Dim nRow As Integer = DataGridViewBBList.SelectedRows(0).Index
 
         Dim objControl As New ControlApp
-        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(0).Value, "Delete")
+        objControl.SetBookBuildingArchive(DataGridViewBBList.SelectedRows(0).Cells(COL_BB_ID).Value, "Delete")
 
         OrderDirtyFlag = True
 
@@ -88,13 +88,13 @@ Public Class XtraFormArchive
     End Sub
 
     Private Sub DataGridViewBBList_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridViewBBList.CellFormatting
-        If DataGridViewBBList(1, e.RowIndex).Value.ToString = "1" Then
+        If DataGridViewBBList(COL_STOP_FLAG, e.RowIndex).Value.ToString = "1" Then
             e.CellStyle.ForeColor = Color.Silver
         Else
             e.CellStyle.ForeColor = Color.Black
         End If
         ' The rank color replaces the silver or black row color for this column.
-        If e.ColumnIndex = 8 Then
+        If e.ColumnIndex = COL_FORECAST_RANK Then
             e.CellStyle.ForeColor = GetRankForeColor(e.Value.ToString)
             e.FormattingApplied = True
         End If
@@ -104,16 +104,16 @@ Public Class XtraFormArchive
         ' with N = 3, columns 13–15 are hidden, 16–18 are shown, 19 holds the count, and display
         ' column 17 reads its code from column 14.
         Dim nLeftCount As Integer = DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, e.RowIndex).Value.ToString
-        If e.ColumnIndex > 12 + nLeftCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
-            If e.ColumnIndex >= 12 + nLeftCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And Not e.Value.ToString = "" Then
-                ' The label comes from the raw code N columns to the left, together with hidden
-                ' columns 10 and 11.
-                e.Value = GetStanceName(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(10, e.RowIndex).Value, DataGridViewBBList(11, e.RowIndex).Value)
+        If e.ColumnIndex > COL_FIXING_INDEX + nLeftCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
+            If e.ColumnIndex >= COL_FIXING_INDEX + nLeftCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And Not e.Value.ToString = "" Then
+                ' The label comes from the raw code N columns to the left, together with the hidden
+                ' BB period columns.
+                e.Value = GetStanceName(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBFR_DATE, e.RowIndex).Value, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value)
             End If
-            ' The caution level uses hidden columns 11 and 12. Levels "1" to "3" get stronger
+            ' The caution level uses both hidden end dates. Levels "1" to "3" get stronger
             ' colors, and anything else is black. SelectionForeColor is set too, so the color
             ' stays visible on the selected full row.
-            Select Case IsCautionStance(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(11, e.RowIndex).Value, DataGridViewBBList(12, e.RowIndex).Value)
+            Select Case IsCautionStance(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value, DataGridViewBBList(COL_PETO_DATE, e.RowIndex).Value)
                 Case "1"
                     e.CellStyle.ForeColor = Color.Moccasin
                     e.CellStyle.SelectionForeColor = Color.Moccasin
@@ -141,31 +141,31 @@ Public Class XtraFormArchive
         ' Binding a new table can rebuild the columns, so widths, alignment and visibility are set
         ' again on every refresh.
         DataGridViewBBList.DataSource = dsBookBuilding.Tables("BookBuilding")
-        DataGridViewBBList.Columns(0).Visible = False
-        DataGridViewBBList.Columns(1).Visible = False
-        DataGridViewBBList.Columns(2).Width = 80
-        DataGridViewBBList.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(3).Width = 50
-        DataGridViewBBList.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(4).Width = 160
-        DataGridViewBBList.Columns(5).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(6).Width = 120
-        DataGridViewBBList.Columns(6).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(7).Width = 70
-        DataGridViewBBList.Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(8).Width = 50
-        DataGridViewBBList.Columns(8).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(9).Width = 70
-        DataGridViewBBList.Columns(9).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridViewBBList.Columns(10).Visible = False
-        DataGridViewBBList.Columns(11).Visible = False
-        DataGridViewBBList.Columns(12).Visible = False
+        DataGridViewBBList.Columns(COL_BB_ID).Visible = False
+        DataGridViewBBList.Columns(COL_STOP_FLAG).Visible = False
+        DataGridViewBBList.Columns(COL_MARKET_DATE).Width = 80
+        DataGridViewBBList.Columns(COL_MARKET_DATE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_MARKET_NAME).Width = 50
+        DataGridViewBBList.Columns(COL_MARKET_NAME).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_STOCK_NAME).Width = 160
+        DataGridViewBBList.Columns(COL_FR_DATE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_PP_PRICE).Width = 120
+        DataGridViewBBList.Columns(COL_PP_PRICE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_OFFER_PRICE).Width = 70
+        DataGridViewBBList.Columns(COL_OFFER_PRICE).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_FORECAST_RANK).Width = 50
+        DataGridViewBBList.Columns(COL_FORECAST_RANK).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_OPENING_PRIC).Width = 70
+        DataGridViewBBList.Columns(COL_OPENING_PRIC).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridViewBBList.Columns(COL_BBFR_DATE).Visible = False
+        DataGridViewBBList.Columns(COL_BBTO_DATE).Visible = False
+        DataGridViewBBList.Columns(COL_PETO_DATE).Visible = False
         For iCol As Integer = 0 To dtAccount.Rows.Count - 1
             ' The raw codes are hidden so the user only sees the translated copies.
             DataGridViewBBList.Columns(13 + iCol).Visible = False
         Next
         For iCol As Integer = 0 To dtAccount.Rows.Count - 1
-            DataGridViewBBList.Columns(12 + dtAccount.Rows.Count + 1 + iCol).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            DataGridViewBBList.Columns(COL_FIXING_INDEX + dtAccount.Rows.Count + 1 + iCol).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
         DataGridViewBBList.Columns(DataGridViewBBList.ColumnCount - 1).Visible = False
 
