@@ -103,17 +103,17 @@ Public Class XtraFormArchive
         ' 12+N, and the display columns run from 13+N to the one before the count. For example,
         ' with N = 3, columns 13–15 are hidden, 16–18 are shown, 19 holds the count, and display
         ' column 17 reads its code from column 14.
-        Dim nLeftCount As Integer = DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, e.RowIndex).Value.ToString
-        If e.ColumnIndex > COL_FIXING_INDEX + nLeftCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
-            If e.ColumnIndex >= COL_FIXING_INDEX + nLeftCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And Not e.Value.ToString = "" Then
+        Dim nAccountCount As Integer = DataGridViewBBList(DataGridViewBBList.ColumnCount - 1, e.RowIndex).Value.ToString
+        If e.ColumnIndex > COL_FIXING_INDEX + nAccountCount And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 Then
+            If e.ColumnIndex >= COL_FIXING_INDEX + nAccountCount + 1 And e.ColumnIndex < DataGridViewBBList.ColumnCount - 1 And Not e.Value.ToString = "" Then
                 ' The label comes from the raw code N columns to the left, together with the hidden
                 ' BB period columns.
-                e.Value = GetStanceName(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBFR_DATE, e.RowIndex).Value, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value)
+                e.Value = GetStanceName(DataGridViewBBList(e.ColumnIndex - nAccountCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBFR_DATE, e.RowIndex).Value, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value)
             End If
             ' The caution level uses both hidden end dates. Levels "1" to "3" get stronger
             ' colors, and anything else is black. SelectionForeColor is set too, so the color
             ' stays visible on the selected full row.
-            Select Case IsCautionStance(DataGridViewBBList(e.ColumnIndex - nLeftCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value, DataGridViewBBList(COL_PETO_DATE, e.RowIndex).Value)
+            Select Case IsCautionStance(DataGridViewBBList(e.ColumnIndex - nAccountCount, e.RowIndex).Value.ToString, DataGridViewBBList(COL_BBTO_DATE, e.RowIndex).Value, DataGridViewBBList(COL_PETO_DATE, e.RowIndex).Value)
                 Case "1"
                     e.CellStyle.ForeColor = Color.Moccasin
                     e.CellStyle.SelectionForeColor = Color.Moccasin
