@@ -93,7 +93,7 @@ Public Class XtraFormAccountEdit
         ' was never set (Nothing), this test is False and the edit branch runs.
         If String.Empty.Equals(Me._StockbrokerCode) Then
             Me.TextEditAccountName.Text = String.Empty
-            Me.LookUpEditStockbroker.EditValue = "ZZ00000"
+            Me.LookUpEditStockbroker.EditValue = OTHER_STOCKBROKER_CODE
             Me.CheckEditShowFlag.EditValue = False
         Else
             Me.TextEditAccountName.Text = Me._AcccountName
