@@ -114,15 +114,14 @@ Public Class XtraFormAccountEdit
             Return
         End If
 
-        Dim ds As ControlApp = New ControlApp
+        Dim da As ControlApp = New ControlApp
         ' The same trimmed text is checked here and stored below.
-        Dim ret As Boolean = ds.IsAccountNameDuplicate(Me.TextEditAccountName.Text.Trim(), Me._AcccountId)
-        If ret Then
+        If da.IsAccountNameDuplicate(Me.TextEditAccountName.Text.Trim(), Me._AcccountId) Then
             MessageBox.Show(String.Format(CommonMassage.DuplicateError, "口座名称"), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ds.Dispose()
+            da.Dispose()
             Return
         Else
-            ds.Dispose()
+            da.Dispose()
         End If
         Me._AcccountName = Me.TextEditAccountName.Text.Trim()
         Me._StockbrokerCode = CStr(Me.LookUpEditStockbroker.EditValue)
