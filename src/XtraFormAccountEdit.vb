@@ -126,8 +126,7 @@ Public Class XtraFormAccountEdit
         Me._AcccountName = Me.TextEditAccountName.Text.Trim()
         Me._StockbrokerCode = CStr(Me.LookUpEditStockbroker.EditValue)
         ' Inverted back: checked (hide) stores ShowFlag False.
-        Dim wk_ShowFlag As Boolean = CBool(Me.CheckEditShowFlag.EditValue)
-        If wk_ShowFlag Then
+        If CBool(Me.CheckEditShowFlag.EditValue) Then
             Me._ShowFlag = False
         Else
             Me._ShowFlag = True
