@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors.Controls
 
 ''' <summary>
 ''' Main window. It lists the IPO schedule, shows the selected offering's details, and shows one
-''' entry panel per brokerage account. Grid column layout for N accounts: 0 id, 1 result flag, 2-9
+''' entry panel per brokerage account. Grid column layout for N accounts: 0 id, 1 stop flag, 2-9
 ''' visible data, 10 and 11 BB period from/to, 12 purchase period end, 13..12+N account stances (hidden),
 ''' 13+N..12+2N entry timestamps, last column N itself. Example with N = 3: stances in 13-15,
 ''' timestamps in 16-18, count in 19.
@@ -47,7 +47,7 @@ Public Class XtraFormMain
 
         '色をセットする
         If DataGridViewBBList.Item(COL_STOP_FLAG, e.RowIndex).Value.ToString = "1" Then
-            ' A result flag of "1" greys the whole row out.
+            ' A stop flag of "1" greys the whole row out.
             e.CellStyle.ForeColor = Color.Silver
         Else
             e.CellStyle.ForeColor = Color.Black
